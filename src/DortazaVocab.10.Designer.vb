@@ -1,0 +1,57 @@
+Partial Class DortazaVocab
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TSMI_AH_TypingWrongDelete As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TSMI_AH_SlideNext As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSMI_AH_SlideStop As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSMI_AH_SlideBack As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TSMI_AH_ShowMenuSlide As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSMI_AH_NewBeginVocab As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FontDialog_ChangFongUnderPicture As System.Windows.Forms.FontDialog
+    Friend WithEvents ToolTip1_Voic As System.Windows.Forms.ToolTip
+    Friend WithEvents DORTAZA As System.Windows.Forms.NotifyIcon
+    Friend WithEvents ContextMenu_NotifyIcon As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents TSMI_NI_Show As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSMI_NI_Hide As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSMI_NI_ContactDortaza As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSMI_NI_CloseProgram As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FontDialog2 As System.Windows.Forms.FontDialog
+    Friend WithEvents ErrorProvider1 As System.Windows.Forms.ErrorProvider
+    Friend WithEvents PrintDialog1 As System.Windows.Forms.PrintDialog
+    Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents ColorDialog4 As System.Windows.Forms.ColorDialog
+    Friend WithEvents Colorfontword As System.Windows.Forms.ColorDialog
+    Friend WithEvents TimerTimeNow As System.Windows.Forms.Timer
+    Friend WithEvents Colorbackpicword As System.Windows.Forms.ColorDialog
+    Friend WithEvents Timer6_SliceDown As System.Windows.Forms.Timer
+    Friend WithEvents ColorBlackpicbird As System.Windows.Forms.ColorDialog
+    Friend WithEvents ContextTb1_Typing As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStrip_FontChangTyping As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Timer6_SlideDownVocab As System.Windows.Forms.Timer
+    Friend WithEvents ContextMenuRichTextBox1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents Timer1_TimeNow As System.Timers.Timer
+    Friend WithEvents ContextMenuHideMenuSlide As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents TSMI_AH_HideMenuSlide As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextMenuRichTextBox2 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents TSMI_RTB2_FontChang As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSMI_RTB2_BackgroundCorlor As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSCbB_RTB2_Delimiters As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents TSMI_RTS2_DeleteWorngTyping As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ColorDialog1 As System.Windows.Forms.ColorDialog
+    Friend WithEvents ContextMenuPicture As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents TSMI_Pt_VocabListen As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSMI_Pt_VocabSpell As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSMI_Pt_BackgroundColor As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TSMI_Pt_SlideNext As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSMI_Pt_SlideStop As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSMI_Pt_SlideBack As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TSMI_Pt_SlideMenuShow As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSMI_Pt_NewBeginVocab As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Timer3_NextSlideVocab As System.Windows.Forms.Timer
+    Friend WithEvents ColorDialog2 As System.Windows.Forms.ColorDialog
+    Friend WithEvents Timer5_Stopwatch As System.Windows.Forms.Timer
+End Class

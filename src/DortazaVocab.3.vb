@@ -1,0 +1,4 @@
+Partial Public Class DortazaVocab
+    Inherits System.Windows.Forms.Form
+
+End Class

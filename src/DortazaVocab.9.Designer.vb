@@ -1,0 +1,50 @@
+Partial Class DortazaVocab
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents VRrd_NoSoud As DevComponents.DotNetBar.CheckBoxItem
+    Friend WithEvents VRrd_Sound As DevComponents.DotNetBar.CheckBoxItem
+    Friend WithEvents VRbt_SoundSelect As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents Sound6 As DevComponents.DotNetBar.CheckBoxItem
+    Friend WithEvents Sound1 As DevComponents.DotNetBar.CheckBoxItem
+    Friend WithEvents Sound2 As DevComponents.DotNetBar.CheckBoxItem
+    Friend WithEvents Sound3 As DevComponents.DotNetBar.CheckBoxItem
+    Friend WithEvents Sound4 As DevComponents.DotNetBar.CheckBoxItem
+    Friend WithEvents Sound5 As DevComponents.DotNetBar.CheckBoxItem
+    Friend WithEvents Sound7 As DevComponents.DotNetBar.CheckBoxItem
+    Friend WithEvents Sound8 As DevComponents.DotNetBar.CheckBoxItem
+    Friend WithEvents Sound9 As DevComponents.DotNetBar.CheckBoxItem
+    Friend WithEvents Sound10 As DevComponents.DotNetBar.CheckBoxItem
+    Friend WithEvents RibbonBar10 As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents ButtonItem14 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents RibbonBar17 As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents ButtonItem15 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents RibbonBar26 As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents VCbt_VocabSpell As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents RibbonBar18 As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents VCbt_VocabSound As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents RB_selectUpdownFont As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents VCcb_CharacterSelect As System.Windows.Forms.ComboBox
+    Friend WithEvents ControlContainerItem3 As DevComponents.DotNetBar.ControlContainerItem
+    Friend WithEvents RibbonBar_select_V_W_M As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents VCrd_Vocab As DevComponents.DotNetBar.CheckBoxItem
+    Friend WithEvents VCrd_Word As DevComponents.DotNetBar.CheckBoxItem
+    Friend WithEvents VCrd_Meaning As DevComponents.DotNetBar.CheckBoxItem
+    Friend WithEvents RibbonBar_VocabHide As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents VCcb_VocabHiden As DevComponents.DotNetBar.CheckBoxItem
+    Friend WithEvents Label_No As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents lbRound As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents lbAllRight As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents lbAllWrong As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents Time_Label As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents bt_Back As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents bt_Stop As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents bt_Next As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ComboTimeDelay As System.Windows.Forms.ComboBox
+    Friend WithEvents bt_NextSlide As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents bt_BackSlide As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents bt_StopSlide As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents FontDialog3_threeWord As System.Windows.Forms.FontDialog
+    Friend WithEvents ContextMenu_AreaHome As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents TSMI_AH_VocabListen As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSMI_AM_VocabSpell As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,33 @@
+Imports System.Drawing.Image
+Imports System.Media
+
+Partial Public Class Form_VocabCreate
+    Inherits System.Windows.Forms.Form
+
+    'ลากไฟล์รูปมาลงในภาพ
+    Private Sub pb_DragDrop(ByVal sender As Object, ByVal e As DragEventArgs)
+        Try
+            ' Only the first dropped file is used; any others in the same drop are ignored. The
+            ' FileDrop data arrives as an array of path strings, so element 0 is the first path.
+            ' Image.FromFile keeps the file open for as long as the image lives, so the dropped
+            ' file stays locked until the picture is replaced or disposed.
+            PictureBox_picword.Image = System.Drawing.Image.FromFile(DirectCast(e.Data.GetData(DataFormats.FileDrop), System.Array).GetValue(0).ToString)
+        Catch ex As Exception
+            ' Any failure to load the first file lands here: a non-image file, a missing file or
+            ' an unreadable path. Only a generic message is shown, and the picture keeps its
+            ' previous image.
+            MessageBox.Show("Error")
+        End Try
+    End Sub
+    'ลากอยู่
+    Private Sub pb_DragEnter(ByVal sender As Object, ByVal e As DragEventArgs)
+        ' Only file drops get an effect. Text or other data leaves the effect at None, so the drop
+        ' is refused and pb_DragDrop never sees data without a FileDrop array.
+        If e.Data.GetDataPresent(DataFormats.FileDrop) Then
+            ' Copy tells the source the file is read, not moved, so the original stays where it
+            ' was.
+            e.Effect = DragDropEffects.Copy
+        End If
+    End Sub
+
+End Class
