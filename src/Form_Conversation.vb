@@ -30,6 +30,10 @@ Handles Me.MouseMove
 
         End If
     End Sub
+    Private Sub Form1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        poi = e.Location
+    End Sub
+
     Private Sub Form1_MouseUp(ByVal sender As Object, _
 ByVal e As System.Windows.Forms.MouseEventArgs) _
 Handles Me.MouseUp

@@ -12,6 +12,10 @@ Public Class Form_Explanations
             Location = New Point(Location.X + e.X - poi.X, Location.Y + e.Y - poi.Y)
         End If
     End Sub
+    Private Sub Form1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        poi = e.Location
+    End Sub
+
     Private Sub Form1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
         poi = Point.Empty
     End Sub

@@ -85,7 +85,7 @@ Partial Class Form_VocabCreate
         Me.LabelItem13 = New DevComponents.DotNetBar.LabelItem
         Me.RibbonTabItem1 = New DevComponents.DotNetBar.RibbonTabItem
         Me.RibbonTabItem2 = New DevComponents.DotNetBar.RibbonTabItem
-        Me.IxriroNic = New DevComponents.DotNetBar.ButtonItem
+        Me.NaoNic = New DevComponents.DotNetBar.ButtonItem
         Me.ButtonContact = New DevComponents.DotNetBar.ButtonItem
         Me.QatCustomizeItem1 = New DevComponents.DotNetBar.QatCustomizeItem
         Me.SuperTooltip1 = New DevComponents.DotNetBar.SuperTooltip
@@ -274,7 +274,7 @@ Partial Class Form_VocabCreate
         Me.RibbonControl1.Name = "RibbonControl1"
         Me.RibbonControl1.Office2007ColorTable = DevComponents.DotNetBar.Rendering.eOffice2007ColorScheme.Silver
         Me.RibbonControl1.Padding = New System.Windows.Forms.Padding(0, 0, 0, 2)
-        Me.RibbonControl1.QuickToolbarItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.IxriroNic, Me.ButtonContact, Me.QatCustomizeItem1})
+        Me.RibbonControl1.QuickToolbarItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.NaoNic, Me.ButtonContact, Me.QatCustomizeItem1})
         Me.RibbonControl1.Size = New System.Drawing.Size(697, 84)
         Me.RibbonControl1.Style = DevComponents.DotNetBar.eDotNetBarStyle.Office2007
         Me.RibbonControl1.TabGroupHeight = 14
@@ -910,9 +910,9 @@ Partial Class Form_VocabCreate
         '
         'IxriroNic
         '
-        Me.IxriroNic.ImagePaddingHorizontal = 8
-        Me.IxriroNic.Name = "IxriroNic"
-        Me.IxriroNic.Text = "dortaza.com"
+        Me.NaoNic.ImagePaddingHorizontal = 8
+        Me.NaoNic.Name = "IxriroNic"
+        Me.NaoNic.Text = "dortaza.com"
         '
         'ButtonContact
         '

@@ -19,6 +19,10 @@ Public Class Form_Word
         End If
     End Sub
 
+    Private Sub Form1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        poi = e.Location
+    End Sub
+
     Private Sub Form1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
         poi = Point.Empty
     End Sub

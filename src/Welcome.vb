@@ -21,6 +21,10 @@ Partial Public Class Welcome
             Me.Location = point
         End If
     End Sub
+    Private Sub Form1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        poi = e.Location
+    End Sub
+
     Private Sub Form1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp, PictureBox1.MouseUp
         poi = Point.Empty
     End Sub

@@ -229,7 +229,7 @@ Partial Class helpForm2
         Me.ShowToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.HideToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ZalriroToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.IxriroNiccomToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.NaoNiccomToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.CToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.Timer_ข้อความวิ่ง = New System.Timers.Timer
         Me.ColorPickerDropDown16 = New DevComponents.DotNetBar.ColorPickerDropDown
@@ -2562,7 +2562,7 @@ Partial Class helpForm2
         '
         'ContextMenu_NotifyIcon
         '
-        Me.ContextMenu_NotifyIcon.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ShowToolStripMenuItem, Me.HideToolStripMenuItem, Me.ZalriroToolStripMenuItem, Me.IxriroNiccomToolStripMenuItem, Me.CToolStripMenuItem})
+        Me.ContextMenu_NotifyIcon.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ShowToolStripMenuItem, Me.HideToolStripMenuItem, Me.ZalriroToolStripMenuItem, Me.NaoNiccomToolStripMenuItem, Me.CToolStripMenuItem})
         Me.ContextMenu_NotifyIcon.Name = "ContextMenu_NotifyIcon"
         Me.ContextMenu_NotifyIcon.Size = New System.Drawing.Size(137, 114)
         '
@@ -2593,12 +2593,12 @@ Partial Class helpForm2
         '
         'IxriroNiccomToolStripMenuItem
         '
-        Me.IxriroNiccomToolStripMenuItem.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.IxriroNiccomToolStripMenuItem.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.IxriroNiccomToolStripMenuItem.Image = CType(resources.GetObject("IxriroNiccomToolStripMenuItem.Image"), System.Drawing.Image)
-        Me.IxriroNiccomToolStripMenuItem.Name = "IxriroNiccomToolStripMenuItem"
-        Me.IxriroNiccomToolStripMenuItem.Size = New System.Drawing.Size(136, 22)
-        Me.IxriroNiccomToolStripMenuItem.Text = "dortaza.com"
+        Me.NaoNiccomToolStripMenuItem.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.NaoNiccomToolStripMenuItem.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.NaoNiccomToolStripMenuItem.Image = CType(resources.GetObject("IxriroNiccomToolStripMenuItem.Image"), System.Drawing.Image)
+        Me.NaoNiccomToolStripMenuItem.Name = "IxriroNiccomToolStripMenuItem"
+        Me.NaoNiccomToolStripMenuItem.Size = New System.Drawing.Size(136, 22)
+        Me.NaoNiccomToolStripMenuItem.Text = "dortaza.com"
         '
         'CToolStripMenuItem
         '

@@ -1,0 +1,87 @@
+Imports System.Linq
+Imports System.Reflection
+Imports System.Threading
+
+''' <summary>
+''' Runs a test on a UI thread of its own, as the program's windows run: the program's default
+''' form instances (My.Forms) belong to a thread, so every test starts from new windows. It also
+''' answers the modal windows (message boxes, file dialogs) that the program opens as a person would.
+''' </summary>
+Public Module Ui
+
+    Public ReadOnly Messages As New List(Of String)
+
+    Public Sub Run(ByVal body As Action)
+        Dim failure As Exception = Nothing
+        Dim t As New Thread(
+            Sub()
+                Try
+                    body()
+                Catch ex As Exception
+                    failure = ex
+                Finally
+                    For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                        Try : f.Dispose() : Catch : End Try
+                    Next
+                End Try
+            End Sub)
+        t.SetApartmentState(ApartmentState.STA)
+        t.Start()
+        t.Join()
+        If failure IsNot Nothing Then Throw New Exception(failure.ToString(), failure)
+    End Sub
+
+    ''' <summary>Lets the window system and the program's timers run for a while.</summary>
+    Public Sub Pump(Optional ByVal ms As Integer = 200)
+        Dim until As Date = Now.AddMilliseconds(ms)
+        Do
+            Application.DoEvents()
+            Thread.Sleep(10)
+        Loop While Now < until
+    End Sub
+
+    ''' <summary>
+    ''' From now on, each modal window that opens is answered: a message box is recorded in
+    ''' Messages and closed with its first button (or the button whose text is given), a file dialog
+    ''' gets the path typed into its name box and is confirmed.
+    ''' </summary>
+    Public Function Answer(Optional ByVal path As String = Nothing, Optional ByVal button As String = Nothing) As System.Windows.Forms.Timer
+        Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler timer.Tick,
+            Sub()
+                For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                    If Not f.Visible OrElse Not f.Modal Then Continue For
+                    Dim text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                    If text IsNot Nothing Then
+                        Messages.Add(f.Text & "|" & CStr(text.GetValue(f)))
+                        Dim buttons = All(f).OfType(Of Button)().Where(Function(b) b.Visible).ToList()
+                        Dim pick = buttons.FirstOrDefault(Function(b) button IsNot Nothing AndAlso b.Text.Replace("&", "") = button)
+                        If pick Is Nothing Then pick = buttons.First()
+                        pick.PerformClick()
+                    Else
+                        Dim name = All(f).OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown AndAlso c.GetType() Is GetType(ComboBox))
+                        If name Is Nothing Then Continue For
+                        name.Text = path
+                        All(f).OfType(Of Button)().First(Function(b) {"Open", "Save"}.Contains(b.Text.Replace("&", ""))).PerformClick()
+                    End If
+                Next
+            End Sub
+        timer.Start()
+        Return timer
+    End Function
+
+    Private Function All(ByVal c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(All(x)))
+    End Function
+
+    ''' <summary>Reads a Friend or Private member of one of the program's objects.</summary>
+    Public Function Field(ByVal target As Object, ByVal name As String) As Object
+        Dim t As Type = target.GetType()
+        Do While t IsNot Nothing
+            Dim f = t.GetField(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance)
+            If f IsNot Nothing Then Return f.GetValue(target)
+            t = t.BaseType
+        Loop
+        Throw New MissingFieldException(target.GetType().Name, name)
+    End Function
+End Module
