@@ -2,6 +2,8 @@ Imports System.Linq
 Imports System.Reflection
 Imports System.Threading
 
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Runs a test on a UI thread of its own, as the program's windows run: the program's default
 ''' form instances (My.Forms) belong to a thread, so every test starts from new windows. It also
@@ -28,7 +30,7 @@ Public Module Ui
         t.SetApartmentState(ApartmentState.STA)
         t.Start()
         t.Join()
-        If failure IsNot Nothing Then Throw New Exception(failure.ToString(), failure)
+        If failure IsNot Nothing Then Throw New Xunit.Sdk.XunitException(failure.Message & vbLf & failure.StackTrace)
     End Sub
 
     ''' <summary>Lets the window system and the program's timers run for a while.</summary>

@@ -530,20 +530,36 @@ Namespace DevComponents.DotNetBar
         End Sub
 
         Friend Overrides Function CreateView() As Control
-            Dim l As New Label With {.TextAlign = ContentAlignment.MiddleCenter, .UseMnemonic = True, .AutoEllipsis = True}
+            Dim l As New TabHeader With {.TextAlign = ContentAlignment.MiddleCenter, .UseMnemonic = True, .AutoEllipsis = True}
             AddHandler l.Click, Sub(s, e) RaiseClick()
             Return l
         End Function
 
         Friend Overrides Sub UpdateView()
-            Dim l = DirectCast(View, Label)
+            Dim l = DirectCast(View, TabHeader)
             l.Text = Text
             If FontBold <> l.Font.Bold Then l.Font = If(FontBold, New Font(l.Font, FontStyle.Bold), Nothing)
             l.BackColor = If(_selected, Color.White, Color.Transparent)
-            l.BorderStyle = If(_selected, BorderStyle.FixedSingle, BorderStyle.None)
+            l.Selected = _selected
+            l.Invalidate()
             Dim t = MeasureText(Text, l.Font)
             NaturalWidth = t.Width + 12
             l.Size = New Size(NaturalWidth, 23)
+        End Sub
+    End Class
+
+    ''' <summary>The control showing a RibbonTabItem; the selected tab gets a frame.</summary>
+    Friend Class TabHeader
+        Inherits Label
+        Friend Selected As Boolean
+
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            If Selected Then
+                Using p As New Pen(Color.FromArgb(120, 132, 150))
+                    e.Graphics.DrawRectangle(p, 0, 0, Width - 1, Height - 1)
+                End Using
+            End If
         End Sub
     End Class
 
