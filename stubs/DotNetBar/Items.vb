@@ -241,9 +241,11 @@ Namespace DevComponents.DotNetBar
             End While
         End Sub
 
-        Friend Shared Function MeasureText(text As String, font As Font) As Size
+        ''' <summary>Size of one line of text; tight leaves out the padding around it.</summary>
+        Friend Shared Function MeasureText(text As String, font As Font, Optional tight As Boolean = False) As Size
             If String.IsNullOrEmpty(text) Then Return Size.Empty
-            Return TextRenderer.MeasureText(text, font, New Size(Integer.MaxValue, Integer.MaxValue), TextFormatFlags.NoPadding Or TextFormatFlags.SingleLine)
+            Dim flags = TextFormatFlags.SingleLine Or If(tight, TextFormatFlags.NoPadding, TextFormatFlags.Default)
+            Return TextRenderer.MeasureText(text, font, New Size(Integer.MaxValue, Integer.MaxValue), flags)
         End Function
     End Class
 
@@ -542,7 +544,7 @@ Namespace DevComponents.DotNetBar
             l.BackColor = If(_selected, Color.White, Color.Transparent)
             l.Selected = _selected
             l.Invalidate()
-            Dim t = MeasureText(Text, l.Font)
+            Dim t = MeasureText(Text, l.Font, True)
             NaturalWidth = t.Width + 12
             l.Size = New Size(NaturalWidth, 23)
         End Sub
@@ -693,7 +695,7 @@ Namespace DevComponents.DotNetBar
                 DirectCast(c, CheckBox).CheckState = _state
             End If
             Dim t = MeasureText(Text, c.Font)
-            c.Size = New Size(t.Width + 20, Math.Max(t.Height + 2, 17))
+            c.Size = New Size(t.Width + 18, Math.Max(t.Height, 17))
         End Sub
 
         Friend Overrides Sub AddToMenu(target As ToolStripItemCollection)
@@ -775,7 +777,7 @@ Namespace DevComponents.DotNetBar
                 Case StringAlignment.Far : l.TextAlign = ContentAlignment.MiddleRight
                 Case Else : l.TextAlign = ContentAlignment.MiddleLeft
             End Select
-            Dim t = MeasureText(Text, l.Font)
+            Dim t = MeasureText(Text, l.Font, True)
             Dim w = t.Width + 6 + If(_image Is Nothing, 0, _image.Width + 2)
             Dim h = Math.Max(t.Height + 2, If(_image Is Nothing, 0, _image.Height))
             l.Size = New Size(If(_width > 0, _width, w), Math.Max(h, 15))

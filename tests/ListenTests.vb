@@ -1,0 +1,28 @@
+Public Class ListenTests
+
+    Private Shared Function OpenMain() As dortaza.DortazaVocab
+        Dim main = dortaza.My.MyProject.Forms.DortazaVocab
+        main.Show()
+        Ui.Pump()
+        Ui.Answer(Fixture.WriteList())
+        main.ButtonItem18.RaiseClick()
+        Ui.Pump()
+        Return main
+    End Function
+
+    ''' <summary>J6: Vocab Spell reads the word, then speaks its letters one by one at the spelling slider's rate.</summary>
+    <Fact>
+    Public Sub SpellSpeaksWordThenEachLetterAtSpellingRate()
+        Speech.Record()
+        Ui.Run(
+            Sub()
+                Dim main = OpenMain()
+                main.TS_SliderVocabSpell.Value = 35
+                Assert.Equal("Spell Slow -3", main.RibbonBar_VocabSpell.Text)
+                main.VCbt_VocabSpell.RaiseClick()
+                Assert.Equal({"cat", "c", "a", "t"}, Speech.Texts())
+                Assert.All(Speech.Spoken().Skip(1), Sub(l) Assert.StartsWith("-s 126 ", l))
+                Assert.StartsWith("-s 175 ", Speech.Spoken()(0))
+            End Sub)
+    End Sub
+End Class
