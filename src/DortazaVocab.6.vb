@@ -438,6 +438,7 @@ Partial Public Class DortazaVocab
         ' length.
         Tlb_CharacterPosition.Text = TextBox1_Typing.Text.Length()
         PlayEnd()
+        PlayBack()
         lbVocab.ForeColor = CL_ColorVocab.SelectedColor
         TextBox1_Typing.ForeColor = CL_ColorTypign.SelectedColor
         ' The clock starts on the first change.

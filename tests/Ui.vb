@@ -45,7 +45,8 @@ Public Module Ui
     ''' <summary>
     ''' From now on, each modal window that opens is answered: a message box is recorded in
     ''' Messages and closed with its first button (or the button whose text is given), a file dialog
-    ''' gets the path typed into its name box and is confirmed.
+    ''' gets the path typed into its name box and is confirmed, another dialog (font, colour) is
+    ''' closed with its OK button (or the button given).
     ''' </summary>
     Public Function Answer(Optional ByVal path As String = Nothing, Optional ByVal button As String = Nothing) As System.Windows.Forms.Timer
         Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
@@ -62,9 +63,9 @@ Public Module Ui
                         pick.PerformClick()
                     Else
                         Dim name = All(f).OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown AndAlso c.GetType() Is GetType(ComboBox))
-                        If name Is Nothing Then Continue For
-                        name.Text = path
-                        All(f).OfType(Of Button)().First(Function(b) {"Open", "Save"}.Contains(b.Text.Replace("&", ""))).PerformClick()
+                        If name IsNot Nothing Then name.Text = path
+                        Dim names = If(name IsNot Nothing, {"Open", "Save"}, {If(button, "OK")})
+                        All(f).OfType(Of Button)().First(Function(b) names.Contains(b.Text.Replace("&", ""))).PerformClick()
                     End If
                 Next
             End Sub
