@@ -25,4 +25,21 @@ Public Class ListenTests
                 Assert.StartsWith("-s 175 ", Speech.Spoken()(0))
             End Sub)
     End Sub
+
+    ''' <summary>J6: Vocab Listen (and a click on the vocab) speaks the vocab at the reading slider's rate and the volume slider's volume; the sliders set their labels.</summary>
+    <Fact>
+    Public Sub ListenSpeaksVocabAtReadingRateAndVolume()
+        Speech.Record()
+        Ui.Run(
+            Sub()
+                Dim main = OpenMain()
+                main.TS_SliderSpeedListen.Value = 75
+                Assert.Equal("Read Quite 5", main.RibbonBar_VocabListen.Text)
+                main.TS_Volume.Value = 50
+                Assert.Equal("Volume  5", main.TS_RibbonSound.Text)
+                main.TSbt_VocabListen.RaiseClick()
+                main.TSMI_AH_VocabListen.PerformClick()
+                Assert.Equal({"-s 303 -a 50 -- cat", "-s 303 -a 50 -- cat"}, Speech.Spoken())
+            End Sub)
+    End Sub
 End Class
