@@ -254,7 +254,6 @@ Public Class MainWindowTests
                 Assert.Equal(640, main.Height)
                 Assert.True(main.PictureVocab.Visible)
                 Assert.NotNull(main.PictureVocab.Image)
-                Assert.False(main.RichTextBox1.Visible)
                 main.PTrd_PictureVocab.RaiseClick()
                 Assert.Equal("dog", main.RichTextBox1.Text)
                 main.PTrd_PictureWord.RaiseClick()

@@ -108,15 +108,7 @@ Namespace DevComponents.DotNetBar.Controls
             End Set
         End Property
 
-        Public Property SliderOrientation As eOrientation
-            Get
-                Return Orientation
-            End Get
-            Set(value As eOrientation)
-                Orientation = value
-            End Set
-        End Property
-
+        ''' <summary>Vertical for a SliderItem whose SliderOrientation is Vertical.</summary>
         Friend Property Orientation As eOrientation
             Get
                 Return _orientation
@@ -229,7 +221,6 @@ Namespace DevComponents.DotNetBar
         Inherits Component
 
         Private ReadOnly _tip As New ToolTip()
-        Private ReadOnly _infos As New Dictionary(Of Object, SuperTooltipInfo)
 
         Public Sub New()
         End Sub
@@ -238,16 +229,9 @@ Namespace DevComponents.DotNetBar
         End Sub
 
         Public Sub SetSuperTooltip(component As Object, info As SuperTooltipInfo)
-            _infos(component) = info
             Dim c = TryCast(component, Control)
             If c IsNot Nothing Then _tip.SetToolTip(c, If(info Is Nothing, Nothing, info.ToString()))
         End Sub
-
-        Public Function GetSuperTooltip(component As Object) As SuperTooltipInfo
-            Dim info As SuperTooltipInfo = Nothing
-            _infos.TryGetValue(component, info)
-            Return info
-        End Function
 
         Public Property ShowTooltipImmediately As Boolean
             Get

@@ -96,16 +96,8 @@ Namespace DevComponents.DotNetBar
         End Sub
 
         Public Property Name As String = ""
-        Public Property Tag As Object
         Public ReadOnly Property SubItems As SubItemsCollection
         Public ReadOnly Property Shortcuts As New List(Of eShortcut)
-
-        ''' <summary>The item whose SubItems hold this item, if any.</summary>
-        Public ReadOnly Property Parent As BaseItem
-            Get
-                Return If(Collection Is Nothing, Nothing, Collection.OwnerItem)
-            End Get
-        End Property
 
         Public Overridable Property Text As String
             Get
@@ -156,8 +148,11 @@ Namespace DevComponents.DotNetBar
         Public Property GlobalItem As Boolean = True
         Public Property Stretch As Boolean
 
-        ''' <summary>Does what a person's click on the item does.</summary>
+        ''' <summary>Does what a person's click on the item does; nothing when the item, or the bar
+        ''' showing it, is disabled.</summary>
         Public Sub RaiseClick()
+            If Not _enabled Then Return
+            If View IsNot Nothing AndAlso OwnsView AndAlso View.Parent IsNot Nothing AndAlso Not View.Parent.Enabled Then Return
             OnClick()
         End Sub
 
@@ -195,7 +190,7 @@ Namespace DevComponents.DotNetBar
         End Property
 
         ''' <summary>Shows the item's current state in its view.</summary>
-        Public Sub Refresh()
+        Friend Sub Refresh()
             If View Is Nothing OrElse _updating Then Return
             _updating = True
             Try
@@ -216,11 +211,12 @@ Namespace DevComponents.DotNetBar
         Friend Overridable Sub UpdateView()
         End Sub
 
-        ''' <summary>Drops the view so that the bar makes a new one (when its kind changes).</summary>
+        ''' <summary>Drops the view so that the bar makes a new one (when its kind or control changes).</summary>
         Friend Sub RecreateView()
-            If View Is Nothing Then Return
+            Dim old = View
             View = Nothing
             If Collection IsNot Nothing Then Collection.Changed()
+            If old IsNot Nothing AndAlso OwnsView AndAlso old.Parent Is Nothing Then old.Dispose()
         End Sub
 
         ''' <summary>Adds what shows this item in a drop-down menu.</summary>
@@ -260,12 +256,6 @@ Namespace DevComponents.DotNetBar
         Private _dropDown As ContextMenuStrip
         Private _expanded As Boolean
 
-        Public Sub New()
-        End Sub
-        Public Sub New(name As String, text As String)
-            Me.Name = name : Me.Text = text
-        End Sub
-
         Public Property Image As Image
             Get
                 Return _image
@@ -284,10 +274,43 @@ Namespace DevComponents.DotNetBar
             End Set
         End Property
 
+        Private _style As eButtonStyle
+        Private _imagePosition As eImagePosition
+        Private _foreColor As Color = Color.Empty
+        Private _fontBold As Boolean
+
         Public Property ButtonStyle As eButtonStyle
+            Get
+                Return _style
+            End Get
+            Set(value As eButtonStyle)
+                _style = value : Refresh()
+            End Set
+        End Property
         Public Property ImagePosition As eImagePosition
-        Public Property ForeColor As Color = Color.Empty
+            Get
+                Return _imagePosition
+            End Get
+            Set(value As eImagePosition)
+                _imagePosition = value : Refresh()
+            End Set
+        End Property
+        Public Property ForeColor As Color
+            Get
+                Return _foreColor
+            End Get
+            Set(value As Color)
+                _foreColor = value : Refresh()
+            End Set
+        End Property
         Public Property FontBold As Boolean
+            Get
+                Return _fontBold
+            End Get
+            Set(value As Boolean)
+                _fontBold = value : Refresh()
+            End Set
+        End Property
         Public Property FixedSize As Size
         Public Property ImageFixedSize As Size
         Public Property Icon As Icon
@@ -401,19 +424,19 @@ Namespace DevComponents.DotNetBar
                 Case eImagePosition.Right : b.TextImageRelation = TextImageRelation.TextBeforeImage
                 Case Else : b.TextImageRelation = TextImageRelation.ImageBeforeText
             End Select
-            Dim t = MeasureText(b.Text, b.Font)
+            Dim t = MeasureText(b.Text, b.Font, True)
             Dim i = If(img Is Nothing, Size.Empty, img.Size)
             Dim w, h As Integer
             If img IsNot Nothing AndAlso b.Text <> "" Then
                 If ImagePosition = eImagePosition.Top OrElse ImagePosition = eImagePosition.Bottom Then
-                    w = Math.Max(i.Width, t.Width) + 8 : h = i.Height + t.Height + 6
+                    w = Math.Max(i.Width, t.Width) + 14 : h = i.Height + t.Height + 6
                 Else
-                    w = i.Width + t.Width + 12 : h = Math.Max(i.Height, t.Height) + 6
+                    w = i.Width + t.Width + 18 : h = Math.Max(i.Height, t.Height) + 6
                 End If
             ElseIf img IsNot Nothing Then
                 w = i.Width + 8 : h = i.Height + 6
             Else
-                w = t.Width + 12 : h = t.Height + 6
+                w = t.Width + 14 : h = t.Height + 6
             End If
             b.TextAlign = If(HasVisibleSubItems(), ContentAlignment.MiddleLeft, ContentAlignment.MiddleCenter)
             If HasVisibleSubItems() Then w += 10
@@ -694,8 +717,8 @@ Namespace DevComponents.DotNetBar
             Else
                 DirectCast(c, CheckBox).CheckState = _state
             End If
-            Dim t = MeasureText(Text, c.Font)
-            c.Size = New Size(t.Width + 18, Math.Max(t.Height, 17))
+            Dim t = MeasureText(Text, c.Font, True)
+            c.Size = New Size(t.Width + 25, Math.Max(t.Height + 2, 17))
         End Sub
 
         Friend Overrides Sub AddToMenu(target As ToolStripItemCollection)
@@ -1095,8 +1118,8 @@ Namespace DevComponents.DotNetBar
             End If
             ' Horizontal: split into rows, wrapping only if all rows fit the height.
             Dim rows = SplitRows(sizes, area.Width, spacing)
-            If rows.Count > 1 AndAlso RowsHeight(rows, sizes, spacing) > area.Height Then rows = SplitRows(sizes, Integer.MaxValue, spacing)
-            Dim total = RowsHeight(rows, sizes, spacing), width = 0
+            If rows.Count > 1 AndAlso RowsHeight(rows, sizes) > area.Height Then rows = SplitRows(sizes, Integer.MaxValue, spacing)
+            Dim total = RowsHeight(rows, sizes), width = 0
             Dim top = area.Y + Math.Max(0, (area.Height - total) \ 2)
             For Each row In rows
                 Dim rowH = 0, x = area.X
@@ -1126,7 +1149,7 @@ Namespace DevComponents.DotNetBar
             Return rows
         End Function
 
-        Private Function RowsHeight(rows As List(Of List(Of Integer)), sizes As List(Of Size), spacing As Integer) As Integer
+        Private Function RowsHeight(rows As List(Of List(Of Integer)), sizes As List(Of Size)) As Integer
             Dim h = 0
             For Each row In rows
                 Dim rowH = 0

@@ -5,13 +5,20 @@ Imports System.Drawing.Drawing2D
 
 Namespace DevComponents.DotNetBar.Controls
 
-    ''' <summary>A panel with a border and its Text as caption at the top.</summary>
+    ''' <summary>A panel with a border and its Text as caption at the top. As in the original, its
+    ''' children sit in a client area inside the border and below the caption: controls added to it
+    ''' go to an inner panel, so their Locations count from there.</summary>
     Public Class GroupPanel
         Inherits Panel
 
+        Private Const Inset As Integer = 3
+        Private ReadOnly _client As ClientArea
+
         Public Sub New()
             SetStyle(ControlStyles.ResizeRedraw Or ControlStyles.OptimizedDoubleBuffer, True)
-            AddHandler Style.Changed, Sub(s, e) Invalidate()
+            _client = New ClientArea(Me)
+            AddHandler Style.Changed, Sub(s, e) Invalidate(True)
+            PlaceClient()
         End Sub
 
         Public ReadOnly Property Style As New ElementStyle()
@@ -22,9 +29,116 @@ Namespace DevComponents.DotNetBar.Controls
         Public Property ColorSchemeStyle As eDotNetBarStyle
         Public Property TitleImagePosition As eTitleImagePosition
 
+        Private ReadOnly Property CaptionHeight As Integer
+            Get
+                Return If(String.IsNullOrEmpty(Text), 0, Font.Height + 2)
+            End Get
+        End Property
+
+        Private Sub PlaceClient()
+            If _client Is Nothing Then Return
+            Dim top = Inset + CaptionHeight
+            _client.Bounds = New Rectangle(Inset, top, Math.Max(0, Width - 2 * Inset), Math.Max(0, Height - top - Inset))
+        End Sub
+
+        Protected Overrides Function CreateControlsInstance() As ControlCollection
+            Return New GroupControls(Me)
+        End Function
+
+        ''' <summary>Sends added controls to the client area.</summary>
+        Private Class GroupControls
+            Inherits ControlCollection
+            Private ReadOnly _panel As GroupPanel
+            Public Sub New(panel As GroupPanel)
+                MyBase.New(panel)
+                _panel = panel
+            End Sub
+            Public Overrides Sub Add(value As Control)
+                If _panel._client Is Nothing OrElse value Is _panel._client OrElse TypeOf value Is ClientArea Then
+                    MyBase.Add(value)
+                Else
+                    _panel._client.Controls.Add(value)
+                End If
+            End Sub
+            Public Overrides Sub Remove(value As Control)
+                If value IsNot Nothing AndAlso _panel._client IsNot Nothing AndAlso value.Parent Is _panel._client Then
+                    _panel._client.Controls.Remove(value)
+                Else
+                    MyBase.Remove(value)
+                End If
+            End Sub
+        End Class
+
+        ''' <summary>The inner panel; shows the group's background and passes the mouse on to it.</summary>
+        Private Class ClientArea
+            Inherits Panel
+            Private ReadOnly _panel As GroupPanel
+            Public Sub New(panel As GroupPanel)
+                _panel = panel
+                SetStyle(ControlStyles.ResizeRedraw Or ControlStyles.OptimizedDoubleBuffer, True)
+                panel.Controls.Add(Me)
+            End Sub
+            ''' <summary>The group's colour, so that children inherit it.</summary>
+            Public Overrides Property BackColor As Color
+                Get
+                    Return _panel.BackColor
+                End Get
+                Set(value As Color)
+                End Set
+            End Property
+            Protected Overrides Sub OnPaintBackground(e As PaintEventArgs)
+                e.Graphics.Clear(_panel.BackColor)
+                e.Graphics.TranslateTransform(-Left, -Top)
+                PanelPainting.FillBackground(e.Graphics, _panel.ClientRectangle, _panel.Style.BackColor, _panel.Style.BackColor2, _panel.Style.BackColorGradientAngle)
+                e.Graphics.ResetTransform()
+            End Sub
+            Private Function ToGroup(e As MouseEventArgs) As MouseEventArgs
+                Return New MouseEventArgs(e.Button, e.Clicks, e.X + Left, e.Y + Top, e.Delta)
+            End Function
+            Protected Overrides Sub OnClick(e As EventArgs)
+                MyBase.OnClick(e) : _panel.OnClick(e)
+            End Sub
+            Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
+                MyBase.OnMouseDown(e) : _panel.OnMouseDown(ToGroup(e))
+            End Sub
+            Protected Overrides Sub OnMouseUp(e As MouseEventArgs)
+                MyBase.OnMouseUp(e) : _panel.OnMouseUp(ToGroup(e))
+            End Sub
+            Protected Overrides Sub OnMouseMove(e As MouseEventArgs)
+                MyBase.OnMouseMove(e) : _panel.OnMouseMove(ToGroup(e))
+            End Sub
+            Protected Overrides Sub OnMouseHover(e As EventArgs)
+                MyBase.OnMouseHover(e) : _panel.OnMouseHover(e)
+            End Sub
+            Protected Overrides Sub OnMouseLeave(e As EventArgs)
+                MyBase.OnMouseLeave(e) : _panel.OnMouseLeave(e)
+            End Sub
+        End Class
+
+        Protected Overrides Sub OnBackColorChanged(e As EventArgs)
+            MyBase.OnBackColorChanged(e)
+            _client.Invalidate(True)
+        End Sub
+
+        Protected Overrides Sub OnContextMenuStripChanged(e As EventArgs)
+            MyBase.OnContextMenuStripChanged(e)
+            _client.ContextMenuStrip = ContextMenuStrip
+        End Sub
+
+        Protected Overrides Sub OnLayout(e As LayoutEventArgs)
+            PlaceClient()
+            MyBase.OnLayout(e)
+        End Sub
+
         Protected Overrides Sub OnTextChanged(e As EventArgs)
             MyBase.OnTextChanged(e)
+            PlaceClient()
             Invalidate()
+        End Sub
+
+        Protected Overrides Sub OnFontChanged(e As EventArgs)
+            MyBase.OnFontChanged(e)
+            PlaceClient()
         End Sub
 
         Protected Overrides Sub OnPaintBackground(e As PaintEventArgs)
@@ -43,7 +157,7 @@ Namespace DevComponents.DotNetBar.Controls
                 Dim flags = TextFormatFlags.Top Or TextFormatFlags.SingleLine Or TextFormatFlags.EndEllipsis
                 If Style.TextAlignment = eStyleTextAlignment.Center Then flags = flags Or TextFormatFlags.HorizontalCenter
                 If Style.TextAlignment = eStyleTextAlignment.Far Then flags = flags Or TextFormatFlags.Right
-                TextRenderer.DrawText(e.Graphics, Text, Font, New Rectangle(3, 2, Width - 6, Font.Height + 2),
+                TextRenderer.DrawText(e.Graphics, Text, Font, New Rectangle(Inset, Inset, Width - 2 * Inset, CaptionHeight),
                                       If(Style.TextColor.IsEmpty, ForeColor, Style.TextColor), flags)
             End If
         End Sub
@@ -104,6 +218,7 @@ Namespace DevComponents.DotNetBar
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             MyBase.OnPaint(e)
             Dim body = BodyRectangle
+            If body.Width <= 0 OrElse body.Height <= 0 Then Return
             If Style.Border <> eBorderType.None AndAlso Style.BorderSide <> eBorderSide.None AndAlso Not Style.BorderColor.Color.IsEmpty Then
                 Using p As New Pen(Style.BorderColor.Color)
                     e.Graphics.DrawRectangle(p, body.X, body.Y, body.Width - 1, body.Height - 1)
@@ -133,8 +248,37 @@ Namespace DevComponents.DotNetBar
         Private _expandedHeight As Integer
         Private _titleText As String = ""
 
+        Private ReadOnly _title As TitleBar
+
         Public Sub New()
-            AddHandler TitleStyle.Changed, Sub(s, e) Invalidate()
+            _title = New TitleBar(Me) With {.Dock = DockStyle.Top, .Height = TitleHeight}
+            Controls.Add(_title)
+            AddHandler TitleStyle.Changed, Sub(s, e) _title.Invalidate()
+        End Sub
+
+        ''' <summary>The title bar: a child kept above the others, as children may reach under it.</summary>
+        Private Class TitleBar
+            Inherits Control
+            Private ReadOnly _panel As ExpandablePanel
+            Public Sub New(panel As ExpandablePanel)
+                _panel = panel
+                SetStyle(ControlStyles.ResizeRedraw Or ControlStyles.OptimizedDoubleBuffer, True)
+            End Sub
+            Protected Overrides Sub OnPaint(e As PaintEventArgs)
+                Dim st = _panel.TitleStyle
+                Dim r = ClientRectangle
+                Dim c1 = If(st.BackColor1.Color.IsEmpty, SystemColors.ActiveCaption, st.BackColor1.Color)
+                Global.DevComponents.DotNetBar.Controls.PanelPainting.FillBackground(e.Graphics, r, c1, st.BackColor2.Color, st.GradientAngle)
+                Dim flags = TextFormatFlags.VerticalCenter Or TextFormatFlags.SingleLine Or TextFormatFlags.EndEllipsis
+                If st.Alignment = StringAlignment.Center Then flags = flags Or TextFormatFlags.HorizontalCenter
+                TextRenderer.DrawText(e.Graphics, _panel.TitleText, _panel.Font, r,
+                                      If(st.ForeColor.Color.IsEmpty, SystemColors.ActiveCaptionText, st.ForeColor.Color), flags)
+            End Sub
+        End Class
+
+        Protected Overrides Sub OnControlAdded(e As ControlEventArgs)
+            MyBase.OnControlAdded(e)
+            If _title IsNot Nothing AndAlso e.Control IsNot _title Then _title.BringToFront()
         End Sub
 
         Public ReadOnly Property TitleStyle As New ItemStyle()
@@ -146,11 +290,14 @@ Namespace DevComponents.DotNetBar
                 Return _titleText
             End Get
             Set(value As String)
-                _titleText = If(value, "") : Invalidate()
+                _titleText = If(value, "") : _title.Invalidate()
             End Set
         End Property
 
-        ''' <summary>False folds the panel to its title bar; True gives it back its expanded height.</summary>
+        ''' <summary>
+        ''' False folds the panel to its title bar and hides its content; True gives it back its
+        ''' expanded height and shows its content again.
+        ''' </summary>
         Public Property Expanded As Boolean
             Get
                 Return _expanded
@@ -165,6 +312,9 @@ Namespace DevComponents.DotNetBar
                     _expanded = False
                     Height = TitleHeight
                 End If
+                For Each c As Control In Controls
+                    If c IsNot _title Then c.Visible = value
+                Next
                 Invalidate()
             End Set
         End Property
@@ -190,16 +340,6 @@ Namespace DevComponents.DotNetBar
             End Get
         End Property
 
-        Protected Overrides Sub OnPaint(e As PaintEventArgs)
-            MyBase.OnPaint(e)
-            Dim title = New Rectangle(0, 0, Width, TitleHeight)
-            Dim c1 = If(TitleStyle.BackColor1.Color.IsEmpty, SystemColors.ActiveCaption, TitleStyle.BackColor1.Color)
-            Global.DevComponents.DotNetBar.Controls.PanelPainting.FillBackground(e.Graphics, title, c1, TitleStyle.BackColor2.Color, TitleStyle.GradientAngle)
-            Dim flags = TextFormatFlags.VerticalCenter Or TextFormatFlags.SingleLine Or TextFormatFlags.EndEllipsis
-            If TitleStyle.Alignment = StringAlignment.Center Then flags = flags Or TextFormatFlags.HorizontalCenter
-            TextRenderer.DrawText(e.Graphics, _titleText, Font, title,
-                                  If(TitleStyle.ForeColor.Color.IsEmpty, SystemColors.ActiveCaptionText, TitleStyle.ForeColor.Color), flags)
-        End Sub
     End Class
 
 End Namespace

@@ -147,8 +147,8 @@ Namespace DevComponents.DotNetBar
         ' Looks only.
         Public Property AutoOverflowEnabled As Boolean
         Public Property Style As eDotNetBarStyle
-        Public Property TitleStyle As New ElementStyle()
-        Public Property TitleStyleMouseOver As New ElementStyle()
+        Public ReadOnly Property TitleStyle As New ElementStyle()
+        Public ReadOnly Property TitleStyleMouseOver As New ElementStyle()
         Public Property OverflowButtonImage As Image
         Public Property UseNativeDragDrop As Boolean
 

@@ -154,12 +154,6 @@ Namespace DevComponents.Editors
     ''' <summary>An entry of a combo box; shows its Text.</summary>
     Public Class ComboItem
         Public Property Text As String = ""
-        Public Property Tag As Object
-        Public Sub New()
-        End Sub
-        Public Sub New(text As String)
-            Me.Text = text
-        End Sub
         Public Overrides Function ToString() As String
             Return Text
         End Function
