@@ -17,7 +17,8 @@ Public Module Fixture
 
     Public Function Entries() As List(Of dortaza.Vocab_Data)
         Dim picture As Byte()
-        Using bmp As New Bitmap(4, 4), ms As New MemoryStream()
+        Using bmp As New Bitmap(4, 4), g As Graphics = Graphics.FromImage(bmp), ms As New MemoryStream()
+            g.Clear(Color.SteelBlue)
             bmp.Save(ms, Imaging.ImageFormat.Png)
             picture = ms.ToArray()
         End Using

@@ -6,7 +6,7 @@ Imports System.IO
 ''' </summary>
 Public Module Speech
 
-    Private ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "dortaza-tests-speech")
+    Private ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "dortaza-tests-speech-" & Process.GetCurrentProcess().Id)
     Private ReadOnly Log As String = Path.Combine(Folder, "spoken.log")
 
     Public Sub Record()

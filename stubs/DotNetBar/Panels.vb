@@ -21,6 +21,11 @@ Namespace DevComponents.DotNetBar.Controls
             PlaceClient()
         End Sub
 
+        Protected Overrides Sub ScaleControl(factor As SizeF, specified As BoundsSpecified)
+            Scaling.ScaleLimits(Me, factor)
+            MyBase.ScaleControl(factor, specified)
+        End Sub
+
         Public ReadOnly Property Style As New ElementStyle()
         ' Looks only.
         Public ReadOnly Property StyleMouseOver As New ElementStyle()
@@ -191,6 +196,11 @@ Namespace DevComponents.DotNetBar
             AddHandler Style.Changed, Sub(s, e) Invalidate()
         End Sub
 
+        Protected Overrides Sub ScaleControl(factor As SizeF, specified As BoundsSpecified)
+            Scaling.ScaleLimits(Me, factor)
+            MyBase.ScaleControl(factor, specified)
+        End Sub
+
         Public ReadOnly Property Style As New ItemStyle()
         ' Looks only.
         Public ReadOnly Property StyleMouseOver As New ItemStyle()
@@ -342,4 +352,21 @@ Namespace DevComponents.DotNetBar
 
     End Class
 
+End Namespace
+
+Namespace DevComponents.DotNetBar
+    ''' <summary>
+    ''' Windows Forms scales a control's minimum and maximum size with the form's font scaling;
+    ''' Mono does not, so the bars and panels do it themselves before they are scaled.
+    ''' </summary>
+    Friend Module Scaling
+        Friend Sub ScaleLimits(ByVal c As Control, ByVal factor As SizeF)
+            c.MinimumSize = ScaleSize(c.MinimumSize, factor)
+            c.MaximumSize = ScaleSize(c.MaximumSize, factor)
+        End Sub
+
+        Private Function ScaleSize(ByVal s As Size, ByVal factor As SizeF) As Size
+            Return New Size(CInt(s.Width * factor.Width), CInt(s.Height * factor.Height))
+        End Function
+    End Module
 End Namespace

@@ -143,6 +143,11 @@ Namespace DevComponents.DotNetBar
             SetStyle(ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw, True)
         End Sub
 
+        Protected Overrides Sub ScaleControl(factor As SizeF, specified As BoundsSpecified)
+            Scaling.ScaleLimits(Me, factor)
+            MyBase.ScaleControl(factor, specified)
+        End Sub
+
         Public ReadOnly Property Items As SubItemsCollection
         ' Looks only.
         Public Property AutoOverflowEnabled As Boolean
