@@ -57,7 +57,6 @@ Handles Me.MouseUp
         ColorPicker_FontColor.Hide()
         CheckBox_TopForm.Hide()
         Label1.Hide()
-        Label2.Hide()
 
     End Sub
     Private Sub ToolStrip_FontChang_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStrip_FontChang.Click
