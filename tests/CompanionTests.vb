@@ -9,16 +9,6 @@ Public Class CompanionTests
         Return dortaza.My.MyProject.Forms
     End Function
 
-    Private Shared Function OpenMain() As dortaza.DortazaVocab
-        Dim main = F.DortazaVocab
-        main.Show()
-        Ui.Pump()
-        Ui.Answer(Fixture.WriteList())
-        main.ButtonItem18.RaiseClick()
-        Ui.Pump()
-        Return main
-    End Function
-
     ''' <summary>Raises a mouse or keyboard event on a control as the window system does (OnClick, OnMouseDown ...).</summary>
     Private Shared Sub Raise(ByVal c As Control, ByVal method As String, Optional ByVal e As EventArgs = Nothing)
         c.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {If(e, EventArgs.Empty)})
@@ -47,7 +37,7 @@ Public Class CompanionTests
     Public Sub StatisticsListsRoundsAndItsMenuWorks()
         Ui.Run(
             Sub()
-                Dim main = OpenMain()
+                Dim main = Fixture.OpenMain()
                 Dim score = F.Form_Score
                 main.SBbt_Statistics.RaiseClick()
                 For Each w In {"cat", "dog", "extraordinarily"}
@@ -78,7 +68,7 @@ Public Class CompanionTests
         Speech.Record()
         Ui.Run(
             Sub()
-                Dim main = OpenMain()
+                Dim main = Fixture.OpenMain()
                 Dim pic = F.Form_Picture
                 main.bt_Next.RaiseClick()
                 main.SBbt_Picture.RaiseClick()
@@ -98,7 +88,7 @@ Public Class CompanionTests
         Speech.Record()
         Ui.Run(
             Sub()
-                Dim main = OpenMain()
+                Dim main = Fixture.OpenMain()
                 main.SBbt_Vocab.RaiseClick()
                 main.SBbt_Word.RaiseClick()
                 main.SBbt_Meaning.RaiseClick()
@@ -147,7 +137,7 @@ Public Class CompanionTests
         Speech.Record()
         Ui.Run(
             Sub()
-                Dim main = OpenMain()
+                Dim main = Fixture.OpenMain()
                 Dim ex = F.Form_Explanations
                 main.SBbt_Explanations.RaiseClick()
                 main.bt_Next.RaiseClick()
@@ -180,7 +170,7 @@ Public Class CompanionTests
         Environment.SetEnvironmentVariable("TRANSLATE_GLOSSARY", glossary)
         Ui.Run(
             Sub()
-                Dim main = OpenMain()
+                Dim main = Fixture.OpenMain()
                 Dim conv = F.Form_Conversation
                 main.SBbt_Conversation.RaiseClick()
                 main.bt_Next.RaiseClick()
@@ -210,7 +200,7 @@ Public Class CompanionTests
         Speech.Record()
         Ui.Run(
             Sub()
-                Dim main = OpenMain()
+                Dim main = Fixture.OpenMain()
                 main.SBbt_VocabData.RaiseClick()
                 Dim data = Application.OpenForms.OfType(Of dortaza.Form_DataWord)().Single(Function(d) d.Visible)
                 Dim grid = data.DataVocabGridView
@@ -236,7 +226,7 @@ Public Class CompanionTests
     Public Sub NewsWithoutItsSiteGivesTheMainWindowBack()
         Ui.Run(
             Sub()
-                Dim main = OpenMain()
+                Dim main = Fixture.OpenMain()
                 main.bt_News.RaiseClick()
                 Ui.Pump()
                 Assert.False(Application.OpenForms.OfType(Of dortaza.Welcome)().Any(Function(w) w.Visible))
@@ -258,7 +248,7 @@ Public Class CompanionTests
         Environment.SetEnvironmentVariable("PATH", folder & ":" & Environment.GetEnvironmentVariable("PATH"))
         Ui.Run(
             Sub()
-                Dim main = OpenMain()
+                Dim main = Fixture.OpenMain()
                 main.ButtonItem21.RaiseClick()
                 Dim until As Date = Now.AddSeconds(5)
                 Do Until File.Exists(folder & "/opened") OrElse Now > until
@@ -273,7 +263,7 @@ Public Class CompanionTests
     Public Sub CompanionWindowsMoveWithTheMouse()
         Ui.Run(
             Sub()
-                Dim main = OpenMain()
+                Dim main = Fixture.OpenMain()
                 For Each b In {main.SBbt_Statistics, main.SBbt_Picture, main.SBbt_Vocab, main.SBbt_Word, main.SBbt_Meaning, main.SBbt_Explanations, main.SBbt_Conversation}
                     b.RaiseClick()
                 Next

@@ -28,4 +28,15 @@ Public Module Fixture
             New dortaza.Vocab_Data() With {.Vocab = "extraordinarily", .Word = "adverb", .Meaning = "yang-mak", .Explanations = "very", .Conversation = "It was extraordinarily good."},
             New dortaza.Vocab_Data()}
     End Function
+
+    ''' <summary>Shows the main window and opens a list in it through File > Open File.</summary>
+    Public Function OpenMain() As dortaza.DortazaVocab
+        Dim main = dortaza.My.MyProject.Forms.DortazaVocab
+        main.Show()
+        Ui.Pump()
+        Ui.Answer(WriteList())
+        main.ButtonItem18.RaiseClick()
+        Ui.Pump()
+        Return main
+    End Function
 End Module

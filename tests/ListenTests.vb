@@ -1,22 +1,12 @@
 Public Class ListenTests
 
-    Private Shared Function OpenMain() As dortaza.DortazaVocab
-        Dim main = dortaza.My.MyProject.Forms.DortazaVocab
-        main.Show()
-        Ui.Pump()
-        Ui.Answer(Fixture.WriteList())
-        main.ButtonItem18.RaiseClick()
-        Ui.Pump()
-        Return main
-    End Function
-
     ''' <summary>J6: Vocab Spell reads the word, then speaks its letters one by one at the spelling slider's rate.</summary>
     <Fact>
     Public Sub SpellSpeaksWordThenEachLetterAtSpellingRate()
         Speech.Record()
         Ui.Run(
             Sub()
-                Dim main = OpenMain()
+                Dim main = Fixture.OpenMain()
                 main.TS_SliderVocabSpell.Value = 35
                 Assert.Equal("Spell Slow -3", main.RibbonBar_VocabSpell.Text)
                 main.VCbt_VocabSpell.RaiseClick()
@@ -32,7 +22,7 @@ Public Class ListenTests
         Speech.Record()
         Ui.Run(
             Sub()
-                Dim main = OpenMain()
+                Dim main = Fixture.OpenMain()
                 main.TS_SliderSpeedListen.Value = 75
                 Assert.Equal("Read Quite 5", main.RibbonBar_VocabListen.Text)
                 main.TS_Volume.Value = 50

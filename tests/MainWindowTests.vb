@@ -2,16 +2,6 @@ Imports System.Reflection
 
 Public Class MainWindowTests
 
-    Friend Shared Function OpenMain() As dortaza.DortazaVocab
-        Dim main = dortaza.My.MyProject.Forms.DortazaVocab
-        main.Show()
-        Ui.Pump()
-        Ui.Answer(Fixture.WriteList())
-        main.ButtonItem18.RaiseClick()
-        Ui.Pump()
-        Return main
-    End Function
-
     ''' <summary>Types as a person does: one letter at a time.</summary>
     Friend Shared Sub Type(ByVal box As TextBox, ByVal text As String)
         For Each c As Char In text
@@ -35,7 +25,7 @@ Public Class MainWindowTests
     Public Sub TypingRoundCountsRightAndWrongAndReportsIt()
         Ui.Run(
             Sub()
-                Dim main = OpenMain()
+                Dim main = Fixture.OpenMain()
                 Ui.Messages.Clear()
                 Type(main.TextBox1_Typing, "cat")
                 Assert.Equal("dog", main.tbDataVocab.Text)
@@ -63,7 +53,7 @@ Public Class MainWindowTests
     Public Sub DeleteWhenWrongWipesAWrongLetterUntilTurnedOff()
         Ui.Run(
             Sub()
-                Dim main = OpenMain()
+                Dim main = Fixture.OpenMain()
                 Type(main.TextBox1_Typing, "a")
                 Assert.Equal("", main.TextBox1_Typing.Text)
                 ' The designer hides these items, so their click is raised directly.
@@ -79,7 +69,7 @@ Public Class MainWindowTests
     Public Sub PlaybackStepsBackAndEndsTheRoundAtTheFirstEntry()
         Ui.Run(
             Sub()
-                Dim main = OpenMain()
+                Dim main = Fixture.OpenMain()
                 main.bt_Next.RaiseClick()
                 main.bt_Next.RaiseClick()
                 main.bt_StopSlide.RaiseClick()
@@ -102,7 +92,7 @@ Public Class MainWindowTests
     Public Sub NextBackAndBeginStepThroughTheList()
         Ui.Run(
             Sub()
-                Dim main = OpenMain()
+                Dim main = Fixture.OpenMain()
                 main.bt_Next.RaiseClick()
                 main.bt_Next.RaiseClick()
                 main.bt_Next.RaiseClick()
@@ -126,7 +116,7 @@ Public Class MainWindowTests
     Public Sub SlideShowMovesForwardsWrapsAndMovesBackwards()
         Ui.Run(
             Sub()
-                Dim main = OpenMain()
+                Dim main = Fixture.OpenMain()
                 main.ComboTimeDelay.Text = "2"
                 Dim shown As New List(Of String)
                 AddHandler main.tbDataVocab.TextChanged, Sub() If shown.LastOrDefault() <> main.tbDataVocab.Text OrElse shown.Count = 0 Then shown.Add(main.tbDataVocab.Text)
@@ -147,7 +137,7 @@ Public Class MainWindowTests
     Public Sub SlideWaitsItsDelayBeforeMoving()
         Ui.Run(
             Sub()
-                Dim main = OpenMain()
+                Dim main = Fixture.OpenMain()
                 main.ComboTimeDelay.Text = "10"
                 main.bt_NextSlide.RaiseClick()
                 Ui.Pump(600)
@@ -162,7 +152,7 @@ Public Class MainWindowTests
     Public Sub SlideDelayThatIsNotANumberIsFlagged()
         Ui.Run(
             Sub()
-                Dim main = OpenMain()
+                Dim main = Fixture.OpenMain()
                 main.ComboTimeDelay.Text = "x"
                 main.bt_NextSlide.RaiseClick()
                 Ui.Pump(500)
@@ -178,7 +168,7 @@ Public Class MainWindowTests
         Speech.Record()
         Ui.Run(
             Sub()
-                Dim main = OpenMain()
+                Dim main = Fixture.OpenMain()
                 main.ComboTimeDelay.Text = "1"
                 main.VRrd_SoundSlide.RaiseClick()
                 main.bt_NextSlide.RaiseClick()
@@ -200,7 +190,7 @@ Public Class MainWindowTests
         Speech.Record()
         Ui.Run(
             Sub()
-                Dim main = OpenMain()
+                Dim main = Fixture.OpenMain()
                 main.VRrd_Sound.RaiseClick()
                 Assert.True(main.VRbt_SoundSelect.Enabled)
                 main.Sound1.RaiseClick()
@@ -221,7 +211,7 @@ Public Class MainWindowTests
     Public Sub ChooseWhatToPractiseHideCaseAndFont()
         Ui.Run(
             Sub()
-                Dim main = OpenMain()
+                Dim main = Fixture.OpenMain()
                 main.VCrd_Word.RaiseClick()
                 Assert.Equal("noun", main.RichTextBoxVocab.Text)
                 main.VCrd_Meaning.RaiseClick()
@@ -248,7 +238,7 @@ Public Class MainWindowTests
     Public Sub PictureModesShowThePictureWithTheChosenText()
         Ui.Run(
             Sub()
-                Dim main = OpenMain()
+                Dim main = Fixture.OpenMain()
                 main.bt_Next.RaiseClick()
                 main.PTrd_Picture.RaiseClick()
                 Assert.Equal(640, main.Height)
@@ -275,7 +265,7 @@ Public Class MainWindowTests
     Public Sub ColourPickersColourTheirParts()
         Ui.Run(
             Sub()
-                Dim main = OpenMain()
+                Dim main = Fixture.OpenMain()
                 main.CL_ColorVocab.SelectedColor = Color.Red
                 Assert.Equal(Color.Red, main.RichTextBoxVocab.ForeColor)
                 main.CL_ColorTypign.SelectedColor = Color.Blue
@@ -296,7 +286,7 @@ Public Class MainWindowTests
     Public Sub WindowOptionsAndTrayMenu()
         Ui.Run(
             Sub()
-                Dim main = OpenMain()
+                Dim main = Fixture.OpenMain()
                 main.CheckBox_TopMost.PerformClick()
                 Assert.True(main.TopMost)
                 Assert.True(main.FormTop2.Checked)
