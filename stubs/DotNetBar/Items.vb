@@ -348,13 +348,6 @@ Namespace DevComponents.DotNetBar
             End Set
         End Property
 
-        ''' <summary>The drop-down that shows the SubItems (stand-in addition, for tests).</summary>
-        Public ReadOnly Property DropDown As ContextMenuStrip
-            Get
-                Return _dropDown
-            End Get
-        End Property
-
         Friend Function HasVisibleSubItems() As Boolean
             For Each it In SubItems
                 If it.Visible Then Return True
