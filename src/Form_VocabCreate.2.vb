@@ -5,7 +5,7 @@ Partial Public Class Form_VocabCreate
     Inherits System.Windows.Forms.Form
 
     'ลากไฟล์รูปมาลงในภาพ
-    Private Sub pb_DragDrop(ByVal sender As Object, ByVal e As DragEventArgs)
+    Private Sub pb_DragDrop(ByVal sender As Object, ByVal e As DragEventArgs) Handles PictureBox_picword.DragDrop
         Try
             ' Only the first dropped file is used; any others in the same drop are ignored. The
             ' FileDrop data arrives as an array of path strings, so element 0 is the first path.
@@ -20,7 +20,7 @@ Partial Public Class Form_VocabCreate
         End Try
     End Sub
     'ลากอยู่
-    Private Sub pb_DragEnter(ByVal sender As Object, ByVal e As DragEventArgs)
+    Private Sub pb_DragEnter(ByVal sender As Object, ByVal e As DragEventArgs) Handles PictureBox_picword.DragEnter
         ' Only file drops get an effect. Text or other data leaves the effect at None, so the drop
         ' is refused and pb_DragDrop never sees data without a FileDrop array.
         If e.Data.GetDataPresent(DataFormats.FileDrop) Then

@@ -351,7 +351,9 @@ Partial Public Class Form_VocabCreate
     End Sub
     Private Sub TSMI_ListenAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSMI_ListenAll.Click
 
-        ButtonMeaning_Click_1(Me, New EventArgs)
+        Doy = CreateObject("SAPI.spvoice")
+        Doy.rate = -1
+        Doy.speak(Textbox_Conversation.Text)
 
     End Sub
     Private Sub TSMI_SelectListenAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSMI_SelectListenAll.Click

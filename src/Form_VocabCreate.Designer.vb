@@ -939,6 +939,8 @@ Partial Class Form_VocabCreate
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txt_Vocab.BackColor = System.Drawing.Color.WhiteSmoke
         Me.txt_Vocab.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txt_Vocab.ContextMenu = Nothing
+        Me.txt_Vocab.ContextMenuStrip = Me.ContextMenu_Vocab
         Me.txt_Vocab.Font = New System.Drawing.Font("Microsoft Sans Serif", 48.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txt_Vocab.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.txt_Vocab.Location = New System.Drawing.Point(5, 87)
@@ -983,6 +985,8 @@ Partial Class Form_VocabCreate
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txb_Word.BackColor = System.Drawing.Color.WhiteSmoke
         Me.txb_Word.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txb_Word.ContextMenu = Nothing
+        Me.txb_Word.ContextMenuStrip = Me.ContextMenu_Word
         Me.txb_Word.Font = New System.Drawing.Font("Microsoft Sans Serif", 48.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txb_Word.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.txb_Word.Location = New System.Drawing.Point(5, 168)
@@ -998,6 +1002,8 @@ Partial Class Form_VocabCreate
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txb_Meaning.BackColor = System.Drawing.Color.WhiteSmoke
         Me.txb_Meaning.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txb_Meaning.ContextMenu = Nothing
+        Me.txb_Meaning.ContextMenuStrip = Me.ContextMenu_Meaning
         Me.txb_Meaning.Font = New System.Drawing.Font("Microsoft Sans Serif", 48.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txb_Meaning.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.txb_Meaning.Location = New System.Drawing.Point(5, 249)
@@ -1013,6 +1019,7 @@ Partial Class Form_VocabCreate
                     Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.Textbox_Conversation.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.Textbox_Conversation.ContextMenuStrip = Me.CTMI_Conversation
         Me.Textbox_Conversation.Font = New System.Drawing.Font("Microsoft Sans Serif", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.Textbox_Conversation.Location = New System.Drawing.Point(-2, 3)
         Me.Textbox_Conversation.MaxLength = 150000
@@ -1028,6 +1035,7 @@ Partial Class Form_VocabCreate
                     Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.Txb_Explanations.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.Txb_Explanations.ContextMenuStrip = Me.ContextMenu_Explanations
         Me.Txb_Explanations.Font = New System.Drawing.Font("Microsoft Sans Serif", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.Txb_Explanations.Location = New System.Drawing.Point(2, 3)
         Me.Txb_Explanations.MaxLength = 150000
