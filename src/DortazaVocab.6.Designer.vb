@@ -17,6 +17,7 @@ Partial Class DortazaVocab
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.TextBox1_Typing.BackColor = System.Drawing.Color.WhiteSmoke
         Me.TextBox1_Typing.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.TextBox1_Typing.ContextMenu = Nothing
         Me.TextBox1_Typing.ContextMenuStrip = Me.ContextMenuPicture
         Me.TextBox1_Typing.Font = New System.Drawing.Font("Microsoft Sans Serif", 72.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.TextBox1_Typing.Location = New System.Drawing.Point(-10, 306)
