@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 
 ''' <summary>The companion windows (J12-J20), opened from the main window with a list open.</summary>
 Public Class CompanionTests
@@ -8,22 +7,6 @@ Public Class CompanionTests
     Private Shared Function F() As dortaza.My.MyProject.MyForms
         Return dortaza.My.MyProject.Forms
     End Function
-
-    ''' <summary>Raises a mouse or keyboard event on a control as the window system does (OnClick, OnMouseDown ...).</summary>
-    Private Shared Sub Raise(ByVal c As Control, ByVal method As String, Optional ByVal e As EventArgs = Nothing)
-        c.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {If(e, EventArgs.Empty)})
-    End Sub
-
-    ''' <summary>Confirms each font dialog that opens, as a person pressing OK on the font chosen in it.</summary>
-    Private Shared Sub ConfirmDialogs()
-        Dim t As New Timer With {.Interval = 50}
-        AddHandler t.Tick, Sub()
-                               For Each d In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Visible AndAlso x.Modal AndAlso x.AcceptButton IsNot Nothing).ToList()
-                                   d.AcceptButton.PerformClick()
-                               Next
-                           End Sub
-        t.Start()
-    End Sub
 
     ''' <summary>Picks a font in the dialog, runs the menu item and checks that the control took that font.</summary>
     Private Shared Sub AssertFontMenu(ByVal dialog As FontDialog, ByVal item As ToolStripItem, ByVal target As Control)
@@ -93,7 +76,7 @@ Public Class CompanionTests
                 main.SBbt_Word.RaiseClick()
                 main.SBbt_Meaning.RaiseClick()
                 main.bt_Next.RaiseClick()
-                ConfirmDialogs()
+                Ui.Answer()
                 Dim v = F.Form_Vocab, w = F.Form_Word, m = F.Form_Meaning
                 Dim windows As Form() = {v, w, m}
                 Dim labels As Label() = {v.lb_Vocab, w.la_Word, m.lb_Meaning}
@@ -141,7 +124,7 @@ Public Class CompanionTests
                 Dim ex = F.Form_Explanations
                 main.SBbt_Explanations.RaiseClick()
                 main.bt_Next.RaiseClick()
-                ConfirmDialogs()
+                Ui.Answer()
                 Assert.Equal("a loyal pet", ex.text4.Text)
                 ex.ToolStrip_VoicListen.PerformClick()
                 ex.text4.Select(2, 5)
@@ -174,7 +157,7 @@ Public Class CompanionTests
                 Dim conv = F.Form_Conversation
                 main.SBbt_Conversation.RaiseClick()
                 main.bt_Next.RaiseClick()
-                ConfirmDialogs()
+                Ui.Answer()
                 Assert.Equal("The dog runs.", conv.TextBox1.Text)
                 conv.ToolStrip_VocabListenAll.PerformClick()
                 conv.TextBox1.Select(4, 3)

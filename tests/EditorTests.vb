@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 
 Public Class EditorTests
 
@@ -13,11 +12,6 @@ Public Class EditorTests
         Assert.False(main.Visible)
         Return dortaza.My.MyProject.Forms.Form_VocabCreate
     End Function
-
-    ''' <summary>Calls a control's protected On... event raiser (a key, a click, a drop) or WndProc, as the window system does.</summary>
-    Private Shared Sub Raise(ByVal c As Control, ByVal name As String, ByVal e As Object)
-        GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
-    End Sub
 
     ''' <summary>Right-clicks a box as the window system does (WM_CONTEXTMENU) and returns the menu that opens.</summary>
     Private Shared Function RightClick(ByVal box As Control) As ContextMenuStrip

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 Public Class MainWindowTests
 
     ''' <summary>Types as a person does: one letter at a time.</summary>
@@ -7,10 +5,6 @@ Public Class MainWindowTests
         For Each c As Char In text
             box.Text &= c
         Next
-    End Sub
-
-    Private Shared Sub Press(ByVal box As Control, ByVal key As Keys)
-        box.GetType().GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {New KeyEventArgs(key)})
     End Sub
 
     Private Shared Sub PumpUntil(ByVal done As Func(Of Boolean), Optional ByVal ms As Integer = 5000)
@@ -31,7 +25,7 @@ Public Class MainWindowTests
                 Assert.Equal("dog", main.tbDataVocab.Text)
                 Assert.Equal("1", main.Tlb_Correct.Text)
                 Type(main.TextBox1_Typing, "d")
-                Press(main.TextBox1_Typing, Keys.Enter)
+                Raise(main.TextBox1_Typing, "OnKeyDown", New KeyEventArgs(Keys.Enter))
                 Assert.StartsWith(" Wrong !! |Wrong d", Ui.Messages.Single())
                 Assert.Equal("1", main.Tlb_Wrong.Text)
                 Assert.Equal("extraordinarily", main.tbDataVocab.Text)
@@ -57,7 +51,7 @@ Public Class MainWindowTests
                 Type(main.TextBox1_Typing, "a")
                 Assert.Equal("", main.TextBox1_Typing.Text)
                 ' The designer hides these items, so their click is raised directly.
-                main.TSMI_RTB1_TypingWrongDelete.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(main.TSMI_RTB1_TypingWrongDelete, {EventArgs.Empty})
+                Raise(main.TSMI_RTB1_TypingWrongDelete, "OnClick")
                 Assert.False(main.TSMI_AH_TypingWrongDelete.Checked)
                 Type(main.TextBox1_Typing, "a")
                 Assert.Equal("a", main.TextBox1_Typing.Text)

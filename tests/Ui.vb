@@ -77,6 +77,14 @@ Public Module Ui
         Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(All(x)))
     End Function
 
+    ''' <summary>
+    ''' Raises an event on a control or menu item as the window system does, through its protected
+    ''' On... method (OnClick, OnKeyDown, OnMouseDown ...) or WndProc.
+    ''' </summary>
+    Public Sub Raise(ByVal target As Object, ByVal method As String, Optional ByVal e As Object = Nothing)
+        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {If(e, EventArgs.Empty)})
+    End Sub
+
     ''' <summary>Reads a Friend or Private member of one of the program's objects.</summary>
     Public Function Field(ByVal target As Object, ByVal name As String) As Object
         Dim t As Type = target.GetType()
