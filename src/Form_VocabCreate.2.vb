@@ -11,7 +11,12 @@ Partial Public Class Form_VocabCreate
             ' FileDrop data arrives as an array of path strings, so element 0 is the first path.
             ' Image.FromFile keeps the file open for as long as the image lives, so the dropped
             ' file stays locked until the picture is replaced or disposed.
-            PictureBox_picword.Image = System.Drawing.Image.FromFile(DirectCast(e.Data.GetData(DataFormats.FileDrop), System.Array).GetValue(0).ToString)
+            Dim s As String = DirectCast(e.Data.GetData(DataFormats.FileDrop), System.Array).GetValue(0).ToString
+            PictureBox_picword.Image = System.Drawing.Image.FromFile(s)
+            ' As Button_AddPicture_Click does, the entry keeps the file's bytes and path.
+            currentVocab.Picture = System.IO.File.ReadAllBytes(s)
+            currentVocab.PictureName = s
+            dirtyForm = True
         Catch ex As Exception
             ' Any failure to load the first file lands here: a non-image file, a missing file or
             ' an unreadable path. Only a generic message is shown, and the picture keeps its

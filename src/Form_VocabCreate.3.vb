@@ -154,6 +154,7 @@ Partial Public Class Form_VocabCreate
 
         Vocab = FileSerializer.Deserialize(currentFilePath)  'Deserialize the file = open file
         If Vocab.Count <> 0 Then
+            currentPosition = 0
             currentVocab = Vocab.ElementAt(0) ' first entry
             LoadCurrentBird() ' load present file
             dirtyForm = False 'ฟอร์มยังไม่ถูกเปลี่ยนแปลง
@@ -385,12 +386,13 @@ Partial Public Class Form_VocabCreate
 
     ' File Save
     Private Sub ButtonSaveAs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' Copying the text boxes into currentVocab first keeps the latest edits in what is
+        ' serialized. This always prompts for a path.
+        SaveCurrentBird()
 
         ' Saved Dialog
         Dim svdDialog As New SaveFileDialog()
 
-        ' This always prompts and writes only what is already stored in Vocab. Pending edits in
-        ' the boxes are not copied first.
         Try
             'Define where we want the file saved.
             svdDialog.Title = "Save PIO Document"

@@ -266,7 +266,7 @@ Partial Public Class Form_VocabCreate
         ' The + adds numerically because one operand is an Integer. Label1 text "4" gives "5"
         ' here, and the TextChanged handler then shows a total of 4.
         Label_No.Text = f.Label1.Text + 1
-        Tool_No.Text = 1
+        Tool_No.Text = currentPosition + 1
         Me.Enabled = False
     End Sub
 
@@ -452,9 +452,10 @@ Partial Public Class Form_VocabCreate
 
     End Sub
     Private Sub TSMI_PictureDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSMI_PictureDel.Click, ButtonItem4.Click
-        ' Only the displayed image is cleared. currentVocab.Picture and PictureName keep their
-        ' values.
         Me.PictureBox_picword.Image = Nothing
+        currentVocab.Picture = Nothing
+        currentVocab.PictureName = Nothing
+        dirtyForm = True
     End Sub
 
     Private Sub ButtonItem18_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem18.Click
@@ -497,6 +498,7 @@ Partial Public Class Form_VocabCreate
     End Sub
     Private Sub Button_Frist_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Frist.Click
 
+        SaveCurrentBird() ' save current file
         ' Vocab(0) throws ArgumentOutOfRangeException if the list is empty.
         currentPosition = 0
         Tool_No.Text = 1
@@ -507,6 +509,7 @@ Partial Public Class Form_VocabCreate
     End Sub
     Private Sub Button_Last_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Last.Click
 
+        SaveCurrentBird() ' save current file
         Button_AddNewVocab.Enabled = True
         ' The index is 0-based while Tool_No is 1-based, so a total of 4 selects Vocab(3) and
         ' shows 4.
@@ -518,6 +521,7 @@ Partial Public Class Form_VocabCreate
 
     End Sub
     Private Sub Button_AddNewVocab_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_AddNewVocab.Click
+        SaveCurrentBird() ' save current file
         Button_Next.Enabled = False
         ' The position equals the total, one past the last counted entry. With a total of 4 this
         ' reads Vocab(4) and shows 5. Vocab needs an entry at that index or the indexer throws

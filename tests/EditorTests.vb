@@ -123,6 +123,25 @@ Public Class EditorTests
             End Sub)
     End Sub
 
+    ''' <summary>Moving: an edit stays with its entry when the user leaves it by First, Last or Add New.</summary>
+    <Fact>
+    Public Sub EditKeptWhenLeavingByFirstLastOrAddNew()
+        Ui.Run(
+            Sub()
+                Dim ed = OpenEditor()
+                Add(ed, "cat", "dog", "bird")
+                Click(ed.Button_Back)
+                ed.txt_Vocab.Text = "parrot"
+                Click(ed.Button_Frist)
+                ed.txt_Vocab.Text = "kitten"
+                Click(ed.Button_Last)
+                Assert.Equal("parrot/noun/bird-th No.3 of 3", Shown(ed))
+                ed.txt_Vocab.Text = "crow"
+                Click(ed.Button_AddNewVocab)
+                Assert.Equal({"kitten", "dog", "crow", Nothing}, Entries(ed).Select(Function(v) v.Vocab))
+            End Sub)
+    End Sub
+
     ''' <summary>Deleting: at a later entry it shows the entry before; at the first (and last remaining) entry the list restarts with one blank entry.</summary>
     <Fact>
     Public Sub DeleteAtLaterEntryThenAtFirstEntry()
@@ -170,6 +189,37 @@ Public Class EditorTests
             End Sub)
     End Sub
 
+    ''' <summary>Pictures: a deleted picture leaves its entry and a dropped one joins it, through a move and a save.</summary>
+    <Fact>
+    Public Sub DeletedAndDroppedPicturesStayAsLeftInTheSavedFile()
+        Dim png As String = TempFile("p.png")
+        Using bmp As New Bitmap(6, 4)
+            bmp.Save(png, Imaging.ImageFormat.Png)
+        End Using
+        Dim file As String = TempFile("pictures.pio")
+        Ui.Run(
+            Sub()
+                Dim ed = OpenEditor()
+                Dim dialogs = Ui.Answer(png)
+                Click(ed.Button_AddPicture)
+                Add(ed, "cat")
+                Raise(ed.PictureBox_picword, "OnDragDrop", New DragEventArgs(New DataObject(DataFormats.FileDrop, New String() {png}), 0, 10, 10, DragDropEffects.Copy, DragDropEffects.Copy))
+                Add(ed, "dog")
+                Click(ed.Button_Frist)
+                Click(ed.ButtonItem4)
+                Click(ed.Button_Next)
+                Assert.Equal(6, ed.PictureBox_picword.Image.Width)
+                dialogs.Stop()
+                Ui.Answer(file)
+                ed.ButtonItem2.RaiseClick()
+                ed.ButtonItem18.RaiseClick()
+                Ui.Pump()
+                Assert.Null(ed.PictureBox_picword.Image)
+                Assert.Equal({Nothing, png, Nothing}, Entries(ed).Select(Function(v) v.PictureName))
+                Assert.Equal(System.IO.File.ReadAllBytes(png), Entries(ed)(1).Picture)
+            End Sub)
+    End Sub
+
     ''' <summary>J24: a list made in the editor is saved (Save As, then Save); closing with an unsaved entry asks, the main window comes back and opens the file; the editor opens it too.</summary>
     <Fact>
     Public Sub SaveAsSaveCloseThenOpenInMainWindowAndEditor()
@@ -198,6 +248,29 @@ Public Class EditorTests
                 Ui.Pump()
                 Assert.Equal("cat/noun/cat-th No.1 of 2", Shown(ed))
                 Assert.Equal("dog", Entries(ed)(1).Vocab)
+            End Sub)
+    End Sub
+
+    ''' <summary>Files: Save As writes what is still in the boxes; opening a list while at a later entry starts it at its first entry.</summary>
+    <Fact>
+    Public Sub SaveAsKeepsBoxesAndOpenStartsAtFirstEntry()
+        Dim file As String = TempFile("edited.pio")
+        Ui.Run(
+            Sub()
+                Dim ed = OpenEditor()
+                Ui.Answer(file)
+                Add(ed, "cat", "dog", "bird")
+                Click(ed.Button_Frist)
+                ed.txt_Vocab.Text = "kitten"
+                ed.ButtonItem1.RaiseClick()
+                Click(ed.Button_Last)
+                ed.ButtonItem18.RaiseClick()
+                Ui.Pump()
+                Application.OpenForms.OfType(Of dortaza.Form_DataWord)().Single().Close()
+                Ui.Pump()
+                Assert.Equal("kitten/noun/cat-th No.1 of 3", Shown(ed))
+                Click(ed.Button_Next)
+                Assert.Equal("dog/noun/dog-th No.2 of 3", Shown(ed))
             End Sub)
     End Sub
 
@@ -254,15 +327,18 @@ Public Class EditorTests
         End Try
     End Sub
 
-    ''' <summary>J27: Show data opens the grid of all entries and disables the editor until the grid window closes.</summary>
+    ''' <summary>J27: Show data opens the grid of all entries and disables the editor until the grid window closes; the counter stays on the shown entry.</summary>
     <Fact>
     Public Sub ShowDataDisablesEditorUntilGridCloses()
         Ui.Run(
             Sub()
                 Dim ed = OpenEditor()
                 Add(ed, "cat", "dog")
+                Click(ed.Button_Frist)
+                Click(ed.Button_Next)
                 Click(ed.Button_ShowDataVocab)
                 Ui.Pump()
+                Assert.Equal("dog/noun/dog-th No.2 of 2", Shown(ed))
                 Dim grid = Application.OpenForms.OfType(Of dortaza.Form_DataWord)().Single()
                 Assert.True(grid.Visible)
                 Assert.Equal("cat", grid.DataVocabGridView.Rows(0).Cells(0).Value)
@@ -271,6 +347,8 @@ Public Class EditorTests
                 grid.Close()
                 Ui.Pump()
                 Assert.True(ed.Enabled)
+                Click(ed.Button_Next)
+                Assert.Equal("// No.3 of 2", Shown(ed))
             End Sub)
     End Sub
 End Class
