@@ -55,12 +55,12 @@ Partial Public Class DortazaVocab
             lbVocab.Text = tbDataVocab.Text
             font_select()
         ElseIf PTrd_PictureWord.Checked Then
-            VCrd_Vocab.Checked = True
-            lbVocab.Text = tbDataVocab.Text
+            VCrd_Word.Checked = True
+            lbVocab.Text = tbDataWord.Text
             font_select()
         ElseIf PTrd_PictureMeaning.Checked Then
-            VCrd_Vocab.Checked = True
-            lbVocab.Text = tbDataVocab.Text
+            VCrd_Meaning.Checked = True
+            lbVocab.Text = tbDadaMeaning.Text
             font_select()
 
         ElseIf PTrd_VWM.Checked Then
@@ -245,6 +245,8 @@ Partial Public Class DortazaVocab
             ExpandablePanel1_VocabPicture.TitleText = String.Empty
             MessageBox.Show("Round" & lbRound.Text & " All no" & Label_No.Text & "  Time   " _
              & Time_Label.Text & " Min Correct " & lbAllRight.Text & "   Wrong " & lbAllWrong.Text & "  :: " & lbPercent.Text & "%   " & VCcb_CharacterSelect.Text)
+            ' Statistics is opened out of its Close state first, as its button does.
+            SBbt_Statistics_Click(Me, New System.EventArgs)
             ' On an empty list this sets -1, which clears the selection.
             My.Forms.Form_Score.ListBox1_score.SelectedIndex = My.Forms.Form_Score.ListBox1_score.Items.Count - 1
             My.Forms.Form_Score.ListBox1_score.Items.Add("Round" & lbRound.Text & " All no" & Label_No.Text & "  Time   " _

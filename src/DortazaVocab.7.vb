@@ -107,7 +107,8 @@ Partial Public Class DortazaVocab
 
                         MessageBox.Show("No " & Label_No.Text & "  " & vbNewLine & "Times " & Time_Label.Text & " Min " & vbNewLine & "Correct  " & lbAllRight.Text & "  " & vbNewLine & "Wrong  " & lbAllWrong.Text & "   " & vbNewLine & lbPercent.Text & "%" & vbTab & VCcb_CharacterSelect.Text)
 
-                        Form_Score.Show()
+                        ' Statistics is shown and opened out of its Close state, as its button does.
+                        SBbt_Statistics_Click(Me, New System.EventArgs)
                         Form_Score.ListBox1_score.SelectedIndex = Form_Score.ListBox1_score.Items.Count - 1
                         Form_Score.ListBox1_score.Items.Add("All No " & Label_No.Text & "   " & vbNewLine & "  Times " & Time_Label.Text & " Min " & vbNewLine & "Correct  " & lbAllRight.Text & " " & vbNewLine & " Wrong " & lbAllWrong.Text & " " & vbNewLine & lbPercent.Text & "%" & vbTab & VCcb_CharacterSelect.Text)
                         ' Selects the entry just added so the newest score is visible.
@@ -445,6 +446,7 @@ Partial Public Class DortazaVocab
         Sound4.Checked = False
         Sound5.Checked = False
         Sound6.Checked = False
+        Sound7.Checked = False
         Sound8.Checked = False
         Sound9.Checked = False
         Sound10.Checked = False

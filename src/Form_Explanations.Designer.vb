@@ -145,6 +145,7 @@ Partial Class Form_Explanations
         Me.text4.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.text4.BackColor = System.Drawing.SystemColors.Menu
+        Me.text4.ContextMenu = Nothing
         Me.text4.ContextMenuStrip = Me.ContextMenuStrip1
         Me.text4.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.text4.Location = New System.Drawing.Point(0, 0)

@@ -126,9 +126,13 @@ Public Class CompanionTests
                 main.bt_Next.RaiseClick()
                 Ui.Answer()
                 Assert.Equal("a loyal pet", ex.text4.Text)
+                Dim menu = Ui.RightClick(ex.text4)
                 ex.ToolStrip_VoicListen.PerformClick()
+                menu.Close()
                 ex.text4.Select(2, 5)
+                Ui.RightClick(ex.text4)
                 ex.ToolStrip_SelectListen.PerformClick()
+                menu.Close()
                 Assert.Equal({"a loyal pet", "loyal"}, Speech.Texts())
                 AssertFontMenu(ex.FontDialog1, ex.ToolStripFontChang, ex.text4)
                 ex.CheckBox_ShowMenu.Checked = True
@@ -149,7 +153,7 @@ Public Class CompanionTests
     Public Sub ConversationReadsTranslatesDoubleClickedWordAndItsMenuWorks()
         Speech.Record()
         Dim glossary As String = Path.Combine(Path.GetTempPath(), "dortaza-tests-glossary-" & Guid.NewGuid().ToString("N") & ".txt")
-        File.WriteAllText(glossary, "dog" & vbTab & "ma" & vbLf)
+        File.WriteAllText(glossary, "dog" & vbTab & "ma" & vbLf & "runs" & vbTab & "wing" & vbLf)
         Environment.SetEnvironmentVariable("TRANSLATE_GLOSSARY", glossary)
         Ui.Run(
             Sub()
@@ -165,7 +169,11 @@ Public Class CompanionTests
                 Raise(conv.TextBox1, "OnDoubleClick")
                 Assert.Equal("ma", conv.Label2.Text)
                 Assert.True(conv.Label2.Visible)
-                Assert.Equal({"The dog runs.", "dog", "dog"}, Speech.Texts())
+                ' Mono's double-click selects a word with the full stop after it.
+                conv.TextBox1.Select(8, 5)
+                Raise(conv.TextBox1, "OnDoubleClick")
+                Assert.Equal("wing", conv.Label2.Text)
+                Assert.Equal({"The dog runs.", "dog", "dog", "runs."}, Speech.Texts())
                 AssertFontMenu(conv.FontDialog1, conv.ToolStrip_FontChang, conv.TextBox1)
                 conv.CheckBox_ShowMenu.Checked = True
                 conv.ColorPicker_FontColor.SelectedColor = Color.Red

@@ -13,16 +13,6 @@ Public Class EditorTests
         Return dortaza.My.MyProject.Forms.Form_VocabCreate
     End Function
 
-    ''' <summary>Right-clicks a box as the window system does (WM_CONTEXTMENU) and returns the menu that opens.</summary>
-    Private Shared Function RightClick(ByVal box As Control) As ContextMenuStrip
-        ' Mono gives a text box a menu of its own (Control.context_menu), which would open instead and wait for a click.
-        Assert.Null(Ui.Field(box, "context_menu"))
-        Dim p As Point = box.PointToScreen(New Point(5, 5))
-        Raise(box, "WndProc", Message.Create(box.Handle, &H7B, box.Handle, New IntPtr((p.Y << 16) Or p.X)))
-        Assert.True(box.ContextMenuStrip.Visible)
-        Return box.ContextMenuStrip
-    End Function
-
     Private Shared Function Entries(ByVal ed As dortaza.Form_VocabCreate) As List(Of dortaza.Vocab_Data)
         Return CType(Ui.Field(ed, "Vocab"), List(Of dortaza.Vocab_Data))
     End Function
@@ -293,7 +283,7 @@ Public Class EditorTests
                 Click(ed.ButtonMeaning)
                 For Each item In {"txt_Vocab.TSMI_Vocab_VocabListen", "txb_Word.TSMI_Word_WordListen", "Txb_Explanations.TSMI_Explanations_SeletListen",
                                   "Txb_Explanations.TSMI_SelectListenAll", "Textbox_Conversation.TSMI_Conversation_SelectListen", "Textbox_Conversation.TSMI_ListenAll"}
-                    Dim menu = RightClick(ed.Controls.Find(item.Split("."c)(0), True).Single())
+                    Dim menu = Ui.RightClick(ed.Controls.Find(item.Split("."c)(0), True).Single())
                     menu.Items(item.Split("."c)(1)).PerformClick()
                     menu.Close()
                 Next
@@ -312,7 +302,7 @@ Public Class EditorTests
                 Sub()
                     Dim ed = OpenEditor()
                     ed.txt_Vocab.Text = "cat"
-                    Dim translate = RightClick(ed.txt_Vocab).Items("TSMI_Vocab_Translate")
+                    Dim translate = Ui.RightClick(ed.txt_Vocab).Items("TSMI_Vocab_Translate")
                     translate.PerformClick()
                     Assert.Equal("maew", ed.txb_Meaning.Text)
                     Ui.Messages.Clear()

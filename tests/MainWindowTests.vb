@@ -42,6 +42,35 @@ Public Class MainWindowTests
             End Sub)
     End Sub
 
+    ''' <summary>J3: after Statistics' Close, a round's end (a right answer, or Enter on an empty answer) opens Statistics again with the new result.</summary>
+    <Fact>
+    Public Sub RoundEndReopensStatisticsAfterItsClose()
+        Ui.Run(
+            Sub()
+                Dim main = Fixture.OpenMain()
+                Dim score = dortaza.My.MyProject.Forms.Form_Score
+                Ui.Answer()
+                For Each round In {1, 2}
+                    main.SBbt_Statistics.RaiseClick()
+                    score.Button1.PerformClick()
+                    Ui.Pump(400)
+                    Assert.False(score.Visible)
+                    Dim results As Integer = score.ListBox1_score.Items.Count
+                    Type(main.TextBox1_Typing, "cat")
+                    Type(main.TextBox1_Typing, "dog")
+                    If round = 1 Then
+                        Type(main.TextBox1_Typing, "extraordinarily")
+                    Else
+                        Raise(main.TextBox1_Typing, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+                    End If
+                    Ui.Pump(400)
+                    Assert.True(score.Visible)
+                    Assert.Equal(93, score.Height)
+                    Assert.Equal(results + 1, score.ListBox1_score.Items.Count)
+                Next
+            End Sub)
+    End Sub
+
     ''' <summary>J3: with delete-when-wrong on (the default), a wrong letter is wiped; its menu item turns that off in all three items.</summary>
     <Fact>
     Public Sub DeleteWhenWrongWipesAWrongLetterUntilTurnedOff()
@@ -178,7 +207,7 @@ Public Class MainWindowTests
             End Sub)
     End Sub
 
-    ''' <summary>J7: Sound when correct enables the sound list; the chosen sound plays on a right answer (Sound Vocab speaks the word).</summary>
+    ''' <summary>J7: Sound when correct enables the sound list; the chosen sound plays on a right answer (Sound Vocab speaks the word); No Sound unticks every sound.</summary>
     <Fact>
     Public Sub ChosenSoundPlaysOnARightAnswer()
         Speech.Record()
@@ -194,9 +223,11 @@ Public Class MainWindowTests
                 main.Sound6.RaiseClick()
                 Type(main.TextBox1_Typing, "dog")
                 Assert.Equal({"dog"}, Speech.Texts())
+                main.Sound7.RaiseClick()
+                Assert.Equal("Sound 6", main.VR_RibbonPlaySound.Text)
                 main.VRrd_NoSoud.RaiseClick()
                 Assert.False(main.VRbt_SoundSelect.Enabled)
-                Assert.False(main.Sound6.Checked)
+                Assert.False(main.Sound6.Checked Or main.Sound7.Checked)
             End Sub)
     End Sub
 
@@ -251,6 +282,26 @@ Public Class MainWindowTests
                 Assert.Equal(500, main.Height)
                 Assert.False(main.ExpandablePanel1_VocabPicture.Expanded)
                 Assert.True(main.RibbonBar_select_V_W_M.Enabled)
+            End Sub)
+    End Sub
+
+    ''' <summary>J9: in the P + Word and P + Meaning modes the first right typing of the word or the meaning counts and moves on, entry after entry.</summary>
+    <Fact>
+    Public Sub PictureWordAndMeaningModesTakeTheFirstRightTyping()
+        Ui.Run(
+            Sub()
+                Dim main = Fixture.OpenMain()
+                main.PTrd_PictureWord.RaiseClick()
+                Type(main.TextBox1_Typing, "noun")
+                Type(main.TextBox1_Typing, "noun")
+                Assert.Equal("extraordinarily", main.tbDataVocab.Text)
+                Assert.Equal("2", main.Tlb_Correct.Text)
+                main.bt_Stop.RaiseClick()
+                main.PTrd_PictureMeaning.RaiseClick()
+                Type(main.TextBox1_Typing, "maew")
+                Type(main.TextBox1_Typing, "ma")
+                Assert.Equal("extraordinarily", main.tbDataVocab.Text)
+                Assert.Equal("2", main.Tlb_Correct.Text)
             End Sub)
     End Sub
 

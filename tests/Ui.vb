@@ -85,6 +85,16 @@ Public Module Ui
         target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {If(e, EventArgs.Empty)})
     End Sub
 
+    ''' <summary>Right-clicks a box as the window system does (WM_CONTEXTMENU) and returns the menu that opens.</summary>
+    Public Function RightClick(ByVal box As Control) As ContextMenuStrip
+        ' Mono gives a text box a menu of its own (Control.context_menu), which would open instead and wait for a click.
+        Assert.Null(Ui.Field(box, "context_menu"))
+        Dim p As Point = box.PointToScreen(New Point(5, 5))
+        Raise(box, "WndProc", Message.Create(box.Handle, &H7B, box.Handle, New IntPtr((p.Y << 16) Or p.X)))
+        Assert.True(box.ContextMenuStrip.Visible)
+        Return box.ContextMenuStrip
+    End Function
+
     ''' <summary>Reads a Friend or Private member of one of the program's objects.</summary>
     Public Function Field(ByVal target As Object, ByVal name As String) As Object
         Dim t As Type = target.GetType()

@@ -1,9 +1,11 @@
 ' Stand-in for the client of an online translation service, which no registry serves and no
-' machine here can reach. It looks the whole text up, ignoring case and surrounding spaces, in a
-' glossary of tab-separated "text<TAB>translation" lines in the file that the environment variable
-' TRANSLATE_GLOSSARY names. With no glossary, or no line for the text, it throws, as the service
-' does without a connection.
+' machine here can reach. It looks the whole text up, ignoring case and surrounding spaces and
+' punctuation (a double-clicked "cold." is looked up as "cold"), in a glossary of tab-separated
+' "text<TAB>translation" lines in the file that the environment variable TRANSLATE_GLOSSARY
+' names. With no glossary, or no line for the text, it throws, as the service does without a
+' connection.
 Imports System.IO
+Imports System.Text.RegularExpressions
 
 Namespace Google.API.Translate
 
@@ -18,7 +20,7 @@ Namespace Google.API.Translate
             If String.IsNullOrEmpty(path) OrElse Not File.Exists(path) Then
                 Throw New InvalidOperationException("The translation service cannot be reached.")
             End If
-            Dim wanted As String = If(text, "").Trim()
+            Dim wanted As String = Regex.Replace(If(text, ""), "^[\s\p{P}]+|[\s\p{P}]+$", "")
             For Each line As String In File.ReadAllLines(path)
                 Dim parts() As String = line.Split(ControlChars.Tab)
                 If parts.Length >= 2 AndAlso String.Equals(parts(0).Trim(), wanted, StringComparison.OrdinalIgnoreCase) Then
