@@ -9,12 +9,12 @@ Partial Public Class Form_VocabCreate
         Try
             ' Only the first dropped file is used; any others in the same drop are ignored. The
             ' FileDrop data arrives as an array of path strings, so element 0 is the first path.
-            ' Image.FromFile keeps the file open for as long as the image lives, so the dropped
-            ' file stays locked until the picture is replaced or disposed.
             Dim s As String = DirectCast(e.Data.GetData(DataFormats.FileDrop), System.Array).GetValue(0).ToString
-            PictureBox_picword.Image = System.Drawing.Image.FromFile(s)
-            ' As Button_AddPicture_Click does, the entry keeps the file's bytes and path.
-            currentVocab.Picture = System.IO.File.ReadAllBytes(s)
+            ' The file is read once; as Button_AddPicture_Click does, the entry keeps its bytes and
+            ' path and the picture is decoded from those bytes.
+            Dim imagebytes As Byte() = System.IO.File.ReadAllBytes(s)
+            PictureBox_picword.Image = System.Drawing.Image.FromStream(New System.IO.MemoryStream(imagebytes))
+            currentVocab.Picture = imagebytes
             currentVocab.PictureName = s
             dirtyForm = True
         Catch ex As Exception

@@ -42,6 +42,20 @@ Public Class EditorTests
         Return Path.Combine(folder, name)
     End Function
 
+    ''' <summary>A 6 x 4 PNG file, as a person picks or drops one.</summary>
+    Private Shared Function Picture() As String
+        Dim png As String = TempFile("p.png")
+        Using bmp As New Bitmap(6, 4)
+            bmp.Save(png, Imaging.ImageFormat.Png)
+        End Using
+        Return png
+    End Function
+
+    ''' <summary>What the window system hands a control when a file is dragged onto it.</summary>
+    Private Shared Function FileDrop(ByVal file As String) As DragEventArgs
+        Return New DragEventArgs(New DataObject(DataFormats.FileDrop, New String() {file}), 0, 10, 10, DragDropEffects.Copy Or DragDropEffects.Move, DragDropEffects.None)
+    End Function
+
     ''' <summary>J21: vocab and word move on with Enter and are spoken; with the explanations and conversation typed, Add appends the entry, clears the boxes and counts it.</summary>
     <Fact>
     Public Sub TypeEntryWithEnterThenAddAppendsAndCounts()
@@ -154,10 +168,7 @@ Public Class EditorTests
     ''' <summary>J23: a picture comes in by the Add Picture button, by a click on the picture and by a dropped file; Delete Picture takes it off.</summary>
     <Fact>
     Public Sub PictureByButtonClickAndDropThenDelete()
-        Dim png As String = TempFile("p.png")
-        Using bmp As New Bitmap(6, 4)
-            bmp.Save(png, Imaging.ImageFormat.Png)
-        End Using
+        Dim png As String = Picture()
         Ui.Run(
             Sub()
                 Dim ed = OpenEditor()
@@ -171,7 +182,7 @@ Public Class EditorTests
                 Assert.NotNull(ed.PictureBox_picword.Image)
                 Click(ed.ButtonItem4)
                 Assert.Null(ed.PictureBox_picword.Image)
-                Dim drop As New DragEventArgs(New DataObject(DataFormats.FileDrop, New String() {png}), 0, 10, 10, DragDropEffects.Copy Or DragDropEffects.Move, DragDropEffects.None)
+                Dim drop = FileDrop(png)
                 Raise(ed.PictureBox_picword, "OnDragEnter", drop)
                 Assert.Equal(DragDropEffects.Copy, drop.Effect)
                 Raise(ed.PictureBox_picword, "OnDragDrop", drop)
@@ -182,10 +193,7 @@ Public Class EditorTests
     ''' <summary>Pictures: a deleted picture leaves its entry and a dropped one joins it, through a move and a save.</summary>
     <Fact>
     Public Sub DeletedAndDroppedPicturesStayAsLeftInTheSavedFile()
-        Dim png As String = TempFile("p.png")
-        Using bmp As New Bitmap(6, 4)
-            bmp.Save(png, Imaging.ImageFormat.Png)
-        End Using
+        Dim png As String = Picture()
         Dim file As String = TempFile("pictures.pio")
         Ui.Run(
             Sub()
@@ -193,7 +201,7 @@ Public Class EditorTests
                 Dim dialogs = Ui.Answer(png)
                 Click(ed.Button_AddPicture)
                 Add(ed, "cat")
-                Raise(ed.PictureBox_picword, "OnDragDrop", New DragEventArgs(New DataObject(DataFormats.FileDrop, New String() {png}), 0, 10, 10, DragDropEffects.Copy, DragDropEffects.Copy))
+                Raise(ed.PictureBox_picword, "OnDragDrop", FileDrop(png))
                 Add(ed, "dog")
                 Click(ed.Button_Frist)
                 Click(ed.ButtonItem4)
