@@ -85,7 +85,13 @@ Partial Public Class DortazaVocab
                 Label15.Text = 0
                 Tlb_CharacterPosition.Text = 0
 
-                ' On the last entry the slide stays put, but the counters below are still bumped.
+                ' Runs whether or not the slide moves, so every wrong Enter counts as one wrong
+                ' answer and one attempt. On the last entry the slide stays put.
+                lbAllWrong.Text = lbAllWrong.Text + 1
+
+                Label_No.Text = Label_No.Text + 1
+                Tlb_No.Text = Tlb_No.Text + 1
+
                 If currentPosition < Vocab.Count - 1 Then
 
                     currentPosition = currentPosition + 1
@@ -98,6 +104,10 @@ Partial Public Class DortazaVocab
                     If TextBox1_Typing.Text = String.Empty And tbDataVocab.Text = String.Empty Then
 
                         Timer5_Stopwatch.Enabled = False
+                        ' The number labels were already advanced onto the empty entry, so one is
+                        ' taken off before scoring, as PlayEnd does.
+                        Label_No.Text = Label_No.Text - 1
+                        Tlb_No.Text = Tlb_No.Text - 1
                         sum = 100
                         ' Percent is 100 × right ÷ count. For example, 8 right of 10 gives 80,
                         ' shown as "80.00". This is Double division, so a count of zero yields
@@ -125,8 +135,7 @@ Partial Public Class DortazaVocab
                         Timer3_NextSlideVocab.Stop()
                         Timer4_BackSlideVocab.Stop()
 
-                        ' The counters reset here are raised once more by the increments after
-                        ' this If block.
+                        ' The new round starts from the first entry, as after PlayEnd.
                         Label_No.Text = " 1"
 
                         Tlb_No.Text = "1"
@@ -137,10 +146,11 @@ Partial Public Class DortazaVocab
                         Tlb_UseTime.Text = "00:00"
                         lbAllWrong.Text = "00"
                         lbAllRight.Text = "00"
-                        Label_No.Text = "00"
+                        Label_No.Text = "1"
                         lbAllWrong.Text = "00"
                         TextBox1_Typing.Text = String.Empty
                         TextBox1_Typing.Clear()
+                        lbRound.Text += 1
                     End If
 
                     Me.lbVocab.ForeColor = CL_ColorVocab.SelectedColor
@@ -149,12 +159,6 @@ Partial Public Class DortazaVocab
 
                 End If
 
-                ' Runs whether or not the slide moved, so every wrong Enter counts as one wrong
-                ' answer and one attempt.
-                lbAllWrong.Text = lbAllWrong.Text + 1
-
-                Label_No.Text = Label_No.Text + 1
-                Tlb_No.Text = Tlb_No.Text + 1
                 TextBox1_Typing.Text = String.Empty
                 TextBox1_Typing.Clear()
 

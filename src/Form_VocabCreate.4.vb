@@ -232,14 +232,12 @@ Partial Public Class Form_VocabCreate
             fListen.Read(imagebytes, 0, Convert.ToInt32(fListen.Length))
             fListen.Close()
 
-            ' Bytes and path are stored before decoding, so a file that Image.FromStream rejects
-            ' still stays on the entry. The Catch only reports the error.
-            currentVocab.Picture = imagebytes
-            currentVocab.PictureName = s
             Dim memStream As System.IO.MemoryStream
             memStream = New MemoryStream(imagebytes)
 
             Me.PictureBox_picword.Image = System.Drawing.Image.FromStream(memStream)
+            currentVocab.Picture = imagebytes
+            currentVocab.PictureName = s
             memStream.Dispose()
 
         Catch ex As Exception

@@ -190,7 +190,7 @@ Public Class EditorTests
             End Sub)
     End Sub
 
-    ''' <summary>Pictures: a deleted picture leaves its entry and a dropped one joins it, through a move and a save.</summary>
+    ''' <summary>Pictures: a deleted picture leaves its entry, a dropped one joins it and a file that is not a picture changes nothing, through a move and a save.</summary>
     <Fact>
     Public Sub DeletedAndDroppedPicturesStayAsLeftInTheSavedFile()
         Dim png As String = Picture()
@@ -205,6 +205,18 @@ Public Class EditorTests
                 Add(ed, "dog")
                 Click(ed.Button_Frist)
                 Click(ed.ButtonItem4)
+                Click(ed.Button_Next)
+                Assert.Equal(6, ed.PictureBox_picword.Image.Width)
+                dialogs.Stop()
+                ' A file that is not a picture is refused and the entry keeps its picture.
+                Dim text As String = TempFile("text.png")
+                System.IO.File.WriteAllText(text, "not a picture")
+                dialogs = Ui.Answer(text)
+                Ui.Messages.Clear()
+                Click(ed.Button_AddPicture)
+                Ui.Pump()
+                Assert.StartsWith("Error Storing Image|", Ui.Messages.Single())
+                Click(ed.Button_Back)
                 Click(ed.Button_Next)
                 Assert.Equal(6, ed.PictureBox_picword.Image.Width)
                 dialogs.Stop()

@@ -68,6 +68,10 @@ Public Class MainWindowTests
                     Assert.Equal(93, score.Height)
                     Assert.Equal(results + 1, score.ListBox1_score.Items.Count)
                 Next
+                ' The second round ended on a wrong Enter: it is counted, and the next round starts afresh.
+                Dim last As String = CStr(score.ListBox1_score.Items(score.ListBox1_score.Items.Count - 1))
+                Assert.Matches("Correct  2 \s+Wrong 1 \s+66\.67%", last)
+                Assert.Equal({"1", "1", "00", "00", "3"}, {main.Label_No.Text, main.Tlb_No.Text, main.lbAllRight.Text, main.lbAllWrong.Text, main.lbRound.Text})
             End Sub)
     End Sub
 
