@@ -42,7 +42,7 @@ Public Class MainWindowTests
             End Sub)
     End Sub
 
-    ''' <summary>J3: after Statistics' Close, a round's end (a right answer, or Enter on an empty answer) opens Statistics again with the new result.</summary>
+    ''' <summary>J3: after Statistics' Close, a round's end (a right answer, or Enter on an empty answer) opens Statistics again with the new result; a wrong last answer is counted in it and the next round starts afresh.</summary>
     <Fact>
     Public Sub RoundEndReopensStatisticsAfterItsClose()
         Ui.Run(
