@@ -51,7 +51,9 @@ Partial Public Class DortazaVocab
             ' which clears it as well.
             If Not currentVocab.Picture Is Nothing Then
                 Dim p As System.IO.MemoryStream = New System.IO.MemoryStream(currentVocab.Picture)
-                PictureVocab.Image = Bitmap.FromStream(p)
+                Using img As Image = Bitmap.FromStream(p)
+                    PictureVocab.Image = New Bitmap(img)
+                End Using
                 p.Dispose()
             Else
                 PictureVocab.Image = Nothing
@@ -418,7 +420,7 @@ Partial Public Class DortazaVocab
 
                     ' The message box is modal. The score entry and the counter reset below happen
                     ' only after it is dismissed.
-                    MessageBox.Show("รอบที่  " + lbRound.Text + vbTab + "เวลา " + Time_Label.Text + " นาที " + vbTab + " ถูก " + lbAllRight.Text + " ข้อ" + vbTab + "ผิด " + "")
+                    MessageBox.Show("รอบที่  " + lbRound.Text + vbTab + "เวลา " + Time_Label.Text + " นาที " + vbTab + " ถูก " + lbAllRight.Text + " ข้อ" + vbTab + "ผิด " + lbAllWrong.Text + " ข้อ")
 
                     Form_Score.Show()
                     TextBox1_Typing.Focus()
