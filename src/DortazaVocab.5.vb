@@ -45,7 +45,7 @@ Partial Public Class DortazaVocab
                 Doy_Sound = CreateObject("SAPI.spvoice")
                 Doy_Sound.Volume = TS_Volume.Value
                 Doy_Sound.rate = TS_SliderSpeedListen.Text
-                Doy_Sound.speak(tbDataVocab.Text)
+                Doy_Sound.speak(tbDataWord.Text)
                 Void_W = Nothing
                 Me.Cursor = Cursors.Arrow
                 Me.ExpandablePanel1_VocabPicture.Text = vocabtxt
@@ -55,7 +55,7 @@ Partial Public Class DortazaVocab
                 Doy_Sound = CreateObject("SAPI.spvoice")
                 Doy_Sound.Volume = TS_Volume.Value
                 Doy_Sound.rate = TS_SliderSpeedListen.Text
-                Doy_Sound.speak(tbDataVocab.Text)
+                Doy_Sound.speak(tbDadaMeaning.Text)
                 Void_W = Nothing
                 Me.Cursor = Cursors.Arrow
                 Me.ExpandablePanel1_VocabPicture.Text = vocabtxt
@@ -421,6 +421,7 @@ Partial Public Class DortazaVocab
             Me.GroupPanel_menuSlide.Enabled = True
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Open .pio Document", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     Public Sub PT_SelectV_W_M()
