@@ -372,7 +372,7 @@ Partial Public Class DortazaVocab
                     RichTextBox1.Select(0, Label15.Text)
                     RichTextBoxVocab.Select(0, Label15.Text)
                     RichTextBox1.SelectionColor = CL_ColorCorrect.SelectedColor
-                    RichTextBoxVocab.SelectionColor = CL_ColorVocab.SelectedColor
+                    RichTextBoxVocab.SelectionColor = CL_ColorCorrect.SelectedColor
                     Refresh()
                 ElseIf s3 <> TextBox1_Typing.Text Then
 
