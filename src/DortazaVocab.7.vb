@@ -288,7 +288,7 @@ Partial Public Class DortazaVocab
         ' Counts ticks the same way as the forward timer, using the same delay value.
         If Counter_BackSlideVocab <= CLng(ComboTimeDelay.Text) Then
 
-            Tlb_Delay.Text = intTime1.ToString
+            Tlb_Delay.Text = Counter_BackSlideVocab.ToString
         Else
 
             Label_No.Text = Label_No.Text - 1
