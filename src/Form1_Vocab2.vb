@@ -57,7 +57,7 @@ Partial Public Class DortazaVocab
     End Sub
 
     Private Sub tbDadaMeaning_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbDadaMeaning.TextChanged
-        Form_Meaning.lb_Meaning.Text = lbMeaning.Text
+        Form_Meaning.lb_Meaning.Text = tbDadaMeaning.Text
     End Sub
 
     Private Sub tbDataExplanations_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbDataExplanations.TextChanged
