@@ -20,10 +20,10 @@ Public Class Form_Explanations
         poi = Point.Empty
     End Sub
     ''' <summary>
-    ''' Timer1 is started only by folding and is not stopped in this class, so every 200 ms tick
-    ''' hides the form again.
+    ''' Timer1 is started only by folding; its first tick stops it and hides the form.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        Me.Timer1.Stop()
         Me.Hide()
     End Sub
     Private Sub ButtonColse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonColse.Click
