@@ -173,9 +173,10 @@ Public Class Form_Meaning
             Doy = CreateObject("SAPI.spvoice")
             Doy.rate = 0
             Doy.speak(lb_Meaning.Text)
-            Me.Cursor = Cursors.Arrow
         Catch ex As Exception
 
+        Finally
+            Me.Cursor = Cursors.Arrow
         End Try
     End Sub
 
