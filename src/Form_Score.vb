@@ -114,7 +114,8 @@ Public Class Form_Score
 
     'Timer show/hide from
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        ' Timer1 is not stopped here, so Hide runs again on every 200 ms tick.
+        ' Timer1 is stopped here, so Hide runs only once per close.
+        Timer1.Stop()
         Me.Hide()
     End Sub
 
