@@ -187,6 +187,7 @@ Public Class Form_Vocab
 
             End With
         Catch ex As Exception
+            Me.Cursor = Cursors.Arrow
         End Try
     End Sub
 
