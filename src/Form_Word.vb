@@ -174,8 +174,9 @@ Public Class Form_Word
             Doy = CreateObject("SAPI.spvoice")
             Doy.rate = 0
             Doy.speak(la_Word.Text)
-            Me.Cursor = Cursors.Arrow
         Catch ex As Exception
+        Finally
+            Me.Cursor = Cursors.Arrow
         End Try
     End Sub
     Private Sub la_Word_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles la_Word.Click
