@@ -16,7 +16,7 @@ Public Class ListenTests
             End Sub)
     End Sub
 
-    ''' <summary>J6: Vocab Listen (and a click on the vocab) speaks the vocab at the reading slider's rate and the volume slider's volume; the sliders set their labels.</summary>
+    ''' <summary>J6: Vocab Listen (and a click on the vocab) speaks the vocab at the reading slider's rate and the volume slider's volume, or the word or meaning when that is practised; the sliders set their labels.</summary>
     <Fact>
     Public Sub ListenSpeaksVocabAtReadingRateAndVolume()
         Speech.Record()
@@ -30,6 +30,11 @@ Public Class ListenTests
                 main.TSbt_VocabListen.RaiseClick()
                 main.TSMI_AH_VocabListen.PerformClick()
                 Assert.Equal({"-s 303 -a 50 -- cat", "-s 303 -a 50 -- cat"}, Speech.Spoken())
+                main.VCrd_Word.RaiseClick()
+                main.TSbt_VocabListen.RaiseClick()
+                main.VCrd_Meaning.RaiseClick()
+                main.TSbt_VocabListen.RaiseClick()
+                Assert.Equal({"noun", "maew"}, Speech.Texts().Skip(2))
             End Sub)
     End Sub
 End Class

@@ -91,7 +91,7 @@ Public Class MainWindowTests
             End Sub)
     End Sub
 
-    ''' <summary>J3: in playback the list is typed backwards; reaching the first entry ends the round with its line in Statistics.</summary>
+    ''' <summary>J3: in playback the list is typed backwards; reaching the first entry reports the round's right and wrong counts and shows its line in Statistics, also after Statistics was closed.</summary>
     <Fact>
     Public Sub PlaybackStepsBackAndEndsTheRoundAtTheFirstEntry()
         Ui.Run(
@@ -101,6 +101,10 @@ Public Class MainWindowTests
                 main.bt_Next.RaiseClick()
                 main.bt_StopSlide.RaiseClick()
                 main.CheckBox_Playback.Checked = True
+                Dim score = dortaza.My.MyProject.Forms.Form_Score
+                score.Show()
+                score.Button1.PerformClick()
+                Ui.Pump(400)
                 Ui.Messages.Clear()
                 Type(main.TextBox1_Typing, "extraordinarily")
                 Assert.Equal("dog", main.tbDataVocab.Text)
@@ -108,8 +112,10 @@ Public Class MainWindowTests
                 Type(main.TextBox1_Typing, "dog")
                 Assert.Equal("cat", main.tbDataVocab.Text)
                 Assert.False(main.CheckBox_Playback.Checked)
-                Dim score = dortaza.My.MyProject.Forms.Form_Score
+                Assert.EndsWith("ผิด 00 ข้อ", Ui.Messages.Single())
                 Assert.Contains("ถูก 2 ข้อ", CStr(score.ListBox1_score.Items(score.ListBox1_score.Items.Count - 1)))
+                Ui.Pump(400)
+                Assert.True(score.Visible)
                 Assert.Equal("2", main.lbRound.Text)
             End Sub)
     End Sub
