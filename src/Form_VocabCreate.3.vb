@@ -256,7 +256,9 @@ Partial Public Class Form_VocabCreate
             ' box empty.
             If Not currentVocab.Picture Is Nothing Then ' if not use default image
                 Dim S As New System.IO.MemoryStream(currentVocab.Picture)
-                PictureBox_picword.Image = Image.FromStream(S)
+                Using img As Image = Image.FromStream(S)
+                    PictureBox_picword.Image = New Bitmap(img)
+                End Using
                 S.Dispose()
             Else
                 PictureBox_picword.Image = Nothing ' use default image
