@@ -1,4 +1,0 @@
-Partial Public Class DortazaVocab
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class helpForm2
-    Inherits System.Windows.Forms.Form
-
-End Class
