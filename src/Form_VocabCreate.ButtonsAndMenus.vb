@@ -49,7 +49,7 @@ Partial Public Class Form_VocabCreate
                 currentPosition = currentPosition - 1
                 currentVocab = Vocab(currentPosition)
 
-                LoadCurrentBird()
+                LoadCurrentVocab()
                 dirtyForm = True
                 Me.RibbonBar6.Enabled = True
                 Me.Button_Del.Enabled = True
@@ -496,30 +496,30 @@ Partial Public Class Form_VocabCreate
     End Sub
     Private Sub Button_Frist_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Frist.Click
 
-        SaveCurrentBird() ' save current file
+        SaveCurrentVocab() ' save current file
         ' Vocab(0) throws ArgumentOutOfRangeException if the list is empty.
         currentPosition = 0
         Tool_No.Text = 1
         currentVocab = Vocab(currentPosition)
-        LoadCurrentBird()
+        LoadCurrentVocab()
         Button_Back.Enabled = False
 
     End Sub
     Private Sub Button_Last_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Last.Click
 
-        SaveCurrentBird() ' save current file
+        SaveCurrentVocab() ' save current file
         Button_AddNewVocab.Enabled = True
         ' The index is 0-based while Tool_No is 1-based, so a total of 4 selects Vocab(3) and
         ' shows 4.
         currentPosition = Tool_VocabTotal.Text - 1
         Tool_No.Text = Tool_VocabTotal.Text
         currentVocab = Vocab(currentPosition)
-        LoadCurrentBird()
+        LoadCurrentVocab()
 
 
     End Sub
     Private Sub Button_AddNewVocab_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_AddNewVocab.Click
-        SaveCurrentBird() ' save current file
+        SaveCurrentVocab() ' save current file
         Button_Next.Enabled = False
         ' The position equals the total, one past the last counted entry. With a total of 4 this
         ' reads Vocab(4) and shows 5. Vocab needs an entry at that index or the indexer throws
@@ -527,7 +527,7 @@ Partial Public Class Form_VocabCreate
         currentPosition = Tool_VocabTotal.Text
         Tool_No.Text = Tool_VocabTotal.Text + 1
         currentVocab = Vocab(currentPosition)
-        LoadCurrentBird()
+        LoadCurrentVocab()
         txt_Vocab.Focus()
         Button_Del.Enabled = False
     End Sub

@@ -156,7 +156,7 @@ Partial Public Class Form_VocabCreate
         If Vocab.Count <> 0 Then
             currentPosition = 0
             currentVocab = Vocab.ElementAt(0) ' first entry
-            LoadCurrentBird() ' load present file
+            LoadCurrentVocab() ' load present file
             dirtyForm = False 'ฟอร์มยังไม่ถูกเปลี่ยนแปลง
             RibbonBar6.Enabled = True
             Button_Next.Enabled = True
@@ -176,7 +176,7 @@ Partial Public Class Form_VocabCreate
     Private Sub saveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Copying the text boxes into currentVocab first keeps the latest edits in what is
         ' serialized.
-        SaveCurrentBird()
+        SaveCurrentVocab()
         ' New Path
         If String.IsNullOrEmpty(currentFilePath) Then
             ' The dialog appears only while no path is set. Once a file is opened or saved, this
@@ -211,9 +211,9 @@ Partial Public Class Form_VocabCreate
 
 #End Region
 
-#Region "SaveCurrentBird and LoadCurrentBird"
+#Region "SaveCurrentVocab and LoadCurrentVocab"
     ' save present file
-    Private Sub SaveCurrentBird()
+    Private Sub SaveCurrentVocab()
         ' Fields are copied only when txt_Vocab has text. An entry with a blank vocab box keeps
         ' its old values even if other boxes were typed in. Picture is never copied here, only the
         ' five text fields.
@@ -236,7 +236,7 @@ Partial Public Class Form_VocabCreate
     ''' <summary>
     ''' Each group has its own Try, so a failure in one still lets the others load.
     ''' </summary>
-    Private Sub LoadCurrentBird()
+    Private Sub LoadCurrentVocab()
         ' read data
         Try
             txt_Vocab.Text = currentVocab.Vocab
@@ -280,24 +280,24 @@ Partial Public Class Form_VocabCreate
     ' backward file
     Private Sub tsbNavBack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' save current file
-        SaveCurrentBird()
+        SaveCurrentVocab()
         ' At the first entry nothing moves, but the boxes are still copied into the current entry.
         If currentPosition = 0 Then
         Else
             currentPosition = currentPosition - 1 ' position = position -1
             currentVocab = Vocab(currentPosition) 'open file
-            LoadCurrentBird() 'load file
+            LoadCurrentVocab() 'load file
         End If
     End Sub
     ' Open next file
     Private Sub tsbNavForward_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        SaveCurrentBird() ' save current file
+        SaveCurrentVocab() ' save current file
         ' At the last index nothing moves, but the boxes are still saved.
         If currentPosition >= Vocab.Count - 1 Then ' ถ้าตำเเหง่ปัจจุบัน np<ตำเเหง่สุดท้าย คือ ไม่ใช่ตำเเหง่สุดท้าย
         Else
             currentPosition = currentPosition + 1 'แล้ว ตำเเหง่ ปัจจุบัน + 1
             currentVocab = Vocab(currentPosition) ' เปิดไฟล์
-            LoadCurrentBird() ' โหลดไฟล์ 
+            LoadCurrentVocab() ' โหลดไฟล์ 
         End If
     End Sub
 
@@ -305,7 +305,7 @@ Partial Public Class Form_VocabCreate
 
 #Region "Flipping dirty bits on all currentVocab based forms"
     ' Check the status of the form
-    Private Sub txtBirdName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt_Vocab.KeyPress
+    Private Sub txt_Vocab_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt_Vocab.KeyPress
         ' Only keystrokes in txt_Vocab and txb_Meaning mark the form dirty through these handlers.
         ' Text set by code does not.
         dirtyForm = True ' form changed
@@ -390,7 +390,7 @@ Partial Public Class Form_VocabCreate
     Private Sub ButtonSaveAs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Copying the text boxes into currentVocab first keeps the latest edits in what is
         ' serialized. This always prompts for a path.
-        SaveCurrentBird()
+        SaveCurrentVocab()
 
         ' Saved Dialog
         Dim svdDialog As New SaveFileDialog()
@@ -430,7 +430,7 @@ Partial Public Class Form_VocabCreate
     End Sub
     ' Show file previous
     Private Sub Button_Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Back.Click
-        ' Trimming first means SaveCurrentBird stores text without leading or trailing spaces. Any
+        ' Trimming first means SaveCurrentVocab stores text without leading or trailing spaces. Any
         ' exception, such as an out-of-range index or counter text that is not a number, is
         ' swallowed by the final Catch, and whatever state changes already ran are kept.
         Try
@@ -459,7 +459,7 @@ Partial Public Class Form_VocabCreate
                     ' "3".
                     Tool_No.Text -= 1 ' position - 1
                     currentVocab = Vocab(currentPosition) ' open file
-                    LoadCurrentBird() ' load file
+                    LoadCurrentVocab() ' load file
                 Else
                     Button_Del.Enabled = True ' not disabled del buttons
                 End If
@@ -472,15 +472,15 @@ Partial Public Class Form_VocabCreate
                     No = (Label_No.Text)
                     currentPosition = currentPosition - 1 ' position = position - 1
                     currentVocab = Vocab(currentPosition) ' open file
-                    LoadCurrentBird() ' load file
+                    LoadCurrentVocab() ' load file
                 End If
             Else
-                SaveCurrentBird() ' save current file
+                SaveCurrentVocab() ' save current file
                 If Not currentPosition = 0 Then ' if Position not 0
                     currentPosition = currentPosition - 1 ' position = position - 1
                     Tool_No.Text -= 1 ' Position = position - 1
                     currentVocab = Vocab(currentPosition) ' open file
-                    LoadCurrentBird() ' load file
+                    LoadCurrentVocab() ' load file
                 End If
             End If
 
@@ -524,7 +524,7 @@ Partial Public Class Form_VocabCreate
             End If
             Me.Refresh()
 
-            SaveCurrentBird() ' save current file
+            SaveCurrentVocab() ' save current file
             ' No move happens at the last index, so Next then depends only on whether that entry
             ' has vocab text.
             If currentPosition < Vocab.Count - 1 Then '  if Position < Vocab.Count - 1
@@ -534,7 +534,7 @@ Partial Public Class Form_VocabCreate
                 ' not a number throws into the Catch.
                 Tool_No.Text += 1 ' Position = Position+ 1
                 currentVocab = Vocab(currentPosition) 'open file
-                LoadCurrentBird() ' load file
+                LoadCurrentVocab() ' load file
             End If
 
             If currentVocab.Vocab = String.Empty Then ' if Vocab empty
@@ -610,12 +610,12 @@ Partial Public Class Form_VocabCreate
         Txb_Explanations.Text = Trim(Txb_Explanations.Text)
         Textbox_Conversation.Text = Trim(Textbox_Conversation.Text)
 
-        ' This runs before SaveCurrentBird, so it compares the boxes with the values stored before
+        ' This runs before SaveCurrentVocab, so it compares the boxes with the values stored before
         ' this click.
         VWM_empty() ' check buttons vocab
         ' If txt_Vocab is empty nothing is copied, and the previous entry stays as it was while a
         ' new one is still appended.
-        SaveCurrentBird() ' save formfile
+        SaveCurrentVocab() ' save formfile
 
         Button_Back.Enabled = True ' allowing back button
         ' The new entry is created before ClearForm and appended at the end of the list, not after
