@@ -262,7 +262,6 @@ Partial Public Class DortazaVocab
 
     End Sub
     Public Sub CheckBox_slubtee()
-        Dim voc = tbDataVocab.Text
         ' Or evaluates both operands. The first matching branch wins and sets the source that
         ' Vocab_Listen speaks.
         If VCrd_Vocab.CheckState Or PTrd_PictureVocab.Checked Then

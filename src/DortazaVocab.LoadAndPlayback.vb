@@ -15,7 +15,6 @@ Partial Public Class DortazaVocab
         If TSMI_AH_TypingWrongDelete.Checked And Not Tlb_Character1.Text = Tlb_Character2.Text Then
 
             TextBox1_Typing.Text = String.Empty
-            Dim sTextVocab As String = lbVocab.Text
             Label15.Text -= 1
             RichTextBox1.SelectionAlignment = HorizontalAlignment.Center
             Tlb_CharacterPosition.Text -= 1

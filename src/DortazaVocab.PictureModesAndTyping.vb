@@ -308,11 +308,7 @@ Partial Public Class DortazaVocab
                 RichTextBox1.Text = lbVocab.Text
             End If
 
-            Dim s1 As String = lbVocab.Text
-            Dim index As Integer = -1
-            Dim s3 As String = lbVocab.Text
-            Dim s4 As String = lbWord.Text
-            Dim s5 As String = TextBox1_Typing.Text
+            Dim target As String = lbVocab.Text
 
             ' Close-picture mode colours only RichTextBoxVocab; the picture modes below also
             ' colour RichTextBox1.
@@ -324,11 +320,11 @@ Partial Public Class DortazaVocab
 
                 ' Contains, not StartsWith: typed text found anywhere in the target counts as
                 ' correct, and an empty box always matches.
-                If s3.Contains(TextBox1_Typing.Text) Then
+                If target.Contains(TextBox1_Typing.Text) Then
                     RichTextBoxVocab.Select(0, Label15.Text)
                     RichTextBoxVocab.SelectionColor = CL_ColorCorrect.SelectedColor
                     Refresh()
-                ElseIf s3 <> TextBox1_Typing.Text Then
+                ElseIf target <> TextBox1_Typing.Text Then
                     RichTextBox1.Select(0, Label15.Text)
                     ' Set to -1 so that the next increment brings it back to 0.
                     Label15.Text = -1
@@ -368,13 +364,13 @@ Partial Public Class DortazaVocab
                 RichTextBoxVocab.SelectionColor = CL_ColorVocab.SelectedColor
                 RichTextBox1.SelectionColor = CL_ColorVocab.SelectedColor
 
-                If s3.Contains(TextBox1_Typing.Text) Then
+                If target.Contains(TextBox1_Typing.Text) Then
                     RichTextBox1.Select(0, Label15.Text)
                     RichTextBoxVocab.Select(0, Label15.Text)
                     RichTextBox1.SelectionColor = CL_ColorCorrect.SelectedColor
                     RichTextBoxVocab.SelectionColor = CL_ColorCorrect.SelectedColor
                     Refresh()
-                ElseIf s3 <> TextBox1_Typing.Text Then
+                ElseIf target <> TextBox1_Typing.Text Then
 
                     TextBox1_Typing.Clear()
                     RichTextBox1.Select(0, Label15.Text)
