@@ -183,10 +183,10 @@ Public Class Form_Vocab
                 ' SAPI rates run from -10 to 10 with 0 as normal, so -1 speaks slightly slower.
                 Doy.rate = -1
                 Doy.speak(lb_Vocab.Text)
-                .Cursor = Cursors.Arrow
 
             End With
         Catch ex As Exception
+        Finally
             Me.Cursor = Cursors.Arrow
         End Try
     End Sub
