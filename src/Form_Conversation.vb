@@ -64,13 +64,15 @@ Handles Me.MouseUp
         TextBox1.Font = FontDialog1.Font
     End Sub
     Private Sub ToolStrip_FontColor_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStrip_FontColor.Click
-        ColorDialog1.ShowDialog()
-        TextBox1.ForeColor = ColorDialog1.Color
+        If ColorDialog1.ShowDialog() = DialogResult.OK Then
+            TextBox1.ForeColor = ColorDialog1.Color
+        End If
     End Sub
 
     Private Sub ToolStrip_BackgroundColor_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStrip_BackgroundColor.Click
-        ColorDialog2.ShowDialog()
-        TextBox1.BackColor = ColorDialog2.Color
+        If ColorDialog2.ShowDialog() = DialogResult.OK Then
+            TextBox1.BackColor = ColorDialog2.Color
+        End If
     End Sub
 
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs)

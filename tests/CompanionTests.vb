@@ -148,7 +148,7 @@ Public Class CompanionTests
             End Sub)
     End Sub
 
-    ''' <summary>J16: the Conversation window shows the current conversation and reads all of it or the selection; a double-click on a word shows its translation and speaks it; its menu sets font, colours, width and top-most.</summary>
+    ''' <summary>J16: the Conversation window shows the current conversation and reads all of it or the selection; a double-click on a word shows its translation and speaks it; its menu sets font, colours, width and top-most, and a cancelled colour dialog changes nothing.</summary>
     <Fact>
     Public Sub ConversationReadsTranslatesDoubleClickedWordAndItsMenuWorks()
         Speech.Record()
@@ -179,6 +179,9 @@ Public Class CompanionTests
                 conv.ColorPicker_FontColor.SelectedColor = Color.Red
                 conv.CheckBox_Width.Checked = True
                 conv.CheckBox_TopForm.Checked = True
+                Ui.Answer(button:="Cancel")
+                conv.ToolStrip_BackgroundColor.PerformClick()
+                Assert.Equal(SystemColors.Control, conv.TextBox1.BackColor)
                 Assert.Equal(Color.Red, conv.TextBox1.ForeColor)
                 Assert.Equal(400, conv.Width)
                 Assert.True(conv.TopMost)

@@ -12,9 +12,11 @@ Imports System.Threading
 Public Module Ui
 
     Public ReadOnly Messages As New List(Of String)
+    Private answering As System.Windows.Forms.Timer
 
     Public Sub Run(ByVal body As Action)
         Dim failure As Exception = Nothing
+        answering = Nothing
         Dim t As New Thread(
             Sub()
                 Try
@@ -46,10 +48,12 @@ Public Module Ui
     ''' From now on, each modal window that opens is answered: a message box is recorded in
     ''' Messages and closed with its first button (or the button whose text is given), a file dialog
     ''' gets the path typed into its name box and is confirmed, another dialog (font, colour) is
-    ''' closed with its OK button (or the button given).
+    ''' closed with its OK button (or the button given). A later call takes over from this one.
     ''' </summary>
     Public Function Answer(Optional ByVal path As String = Nothing, Optional ByVal button As String = Nothing) As System.Windows.Forms.Timer
+        If answering IsNot Nothing Then answering.Stop()
         Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
+        answering = timer
         AddHandler timer.Tick,
             Sub()
                 For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
