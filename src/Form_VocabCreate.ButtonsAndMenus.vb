@@ -407,7 +407,7 @@ Partial Public Class Form_VocabCreate
         Doy = CreateObject("SAPI.spvoice")
         ' At -3 this speaks slower than the -1 used by the other speak handlers.
         Doy.rate = -3
-        Doy.speak(Txb_Explanations.SelectedText)
+        Doy.speak(txt_Vocab.Text)
 
 
 

@@ -284,7 +284,7 @@ Public Class EditorTests
             End Sub)
     End Sub
 
-    ''' <summary>J25: the Vocab, Word and Meaning buttons and the boxes' context menu listen items speak their text.</summary>
+    ''' <summary>J25: the Vocab, Word and Meaning buttons, the boxes' context menu listen items and a double-click on the vocab box speak their text.</summary>
     <Fact>
     Public Sub ListenButtonsAndMenuItemsSpeak()
         Speech.Record()
@@ -307,7 +307,8 @@ Public Class EditorTests
                     menu.Items(item.Split("."c)(1)).PerformClick()
                     menu.Close()
                 Next
-                Assert.Equal({"cat", "noun", "maew", "cat", "noun", "pet", "a small pet", "have", "I have a cat."}, Speech.Texts())
+                Raise(ed.txt_Vocab, "OnDoubleClick")
+                Assert.Equal({"cat", "noun", "maew", "cat", "noun", "pet", "a small pet", "have", "I have a cat.", "cat"}, Speech.Texts())
             End Sub)
     End Sub
 
