@@ -66,6 +66,7 @@ Partial Public Class Form_VocabCreate
             If MessageBox.Show(Me, "You have not saved the Dortaza Vocab File .pio; would you like to save before exiting?", "Save Dortaza Vocab File .pio", MessageBoxButtons.YesNo) = DialogResult.Yes Then
                 saveToolStripMenuItem_Click(Me, New EventArgs)
             End If
+            Application.Exit()
         Else
             Application.Exit()
         End If
@@ -94,7 +95,7 @@ Partial Public Class Form_VocabCreate
     ' create a new file
     Private Sub newToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Nothing happens when the form is not dirty. After a Yes, the save runs and the list is
-        ' still replaced with an empty one.
+        ' still replaced with a new one.
         If dirtyForm Then
             ' check before create new file
             If MessageBox.Show(Me, "You have not saved the Dortaza Vocab File .pio; would you like to save before exiting?", "Save Dortaza Vocab File .pio", MessageBoxButtons.YesNo) = DialogResult.Yes Then
@@ -108,8 +109,11 @@ Partial Public Class Form_VocabCreate
             End If
             ' and create new file
             Vocab = New List(Of Vocab_Data)
-            ' The list left here is empty. Button_NewFile_Click adds a blank entry after calling
-            ' this, and indexing by currentPosition needs that entry.
+            ' The new list gets the blank entry that the boxes are saved into, and the path of the
+            ' file before is dropped, so the next save asks where to write.
+            currentVocab = New Vocab_Data()
+            Vocab.Add(currentVocab)
+            currentFilePath = Nothing
             ClearForm()
             Txb_Explanations.Text = String.Empty
         End If
@@ -353,15 +357,17 @@ Partial Public Class Form_VocabCreate
         Vocab = New List(Of Vocab_Data)
         currentVocab = New Vocab_Data()
         Vocab.Add(currentVocab)
+        currentFilePath = Nothing
         txt_Vocab.Focus()
     End Sub
     ' Save to file .pio
     Private Sub ButtonItem16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' Copying the text boxes into currentVocab first keeps the latest edits in what is
+        ' serialized. This always prompts for a path.
+        SaveCurrentVocab()
         ' Save Dialog
         Dim svdDialog As New SaveFileDialog()
 
-        ' This always prompts for a path. Unlike saveToolStripMenuItem_Click, it does not copy the
-        ' text boxes into currentVocab first, so only values already stored in Vocab are written.
         Try
             'Define where we want the file saved.
             svdDialog.Title = "Save PIO Document"
@@ -619,10 +625,11 @@ Partial Public Class Form_VocabCreate
 
         Button_Back.Enabled = True ' allowing back button
         ' The new entry is created before ClearForm and appended at the end of the list, not after
-        ' currentPosition.
+        ' currentPosition; the position then moves to it.
         currentVocab = New Vocab_Data() 'create new file
         ClearForm() 'clear textbox
         Vocab.Add(currentVocab) ' add new file
+        currentPosition = Vocab.Count - 1
         PictureBox_picword.Image = Nothing
 
         txt_Vocab.Focus() ' focus textbox

@@ -338,13 +338,18 @@ Public Class EditorTests
         End Try
     End Sub
 
-    ''' <summary>J27: Show data opens the grid of all entries and disables the editor until the grid window closes; the counter stays on the shown entry.</summary>
+    ''' <summary>J27: Show data opens the grid of all entries and disables the editor until the grid window closes; the counter stays on the shown entry, also on the blank entry that Add leaves.</summary>
     <Fact>
     Public Sub ShowDataDisablesEditorUntilGridCloses()
         Ui.Run(
             Sub()
                 Dim ed = OpenEditor()
                 Add(ed, "cat", "dog")
+                Click(ed.Button_ShowDataVocab)
+                Ui.Pump()
+                Assert.Equal("// No.3 of 2", Shown(ed))
+                Application.OpenForms.OfType(Of dortaza.Form_DataWord)().Single().Close()
+                Ui.Pump()
                 Click(ed.Button_Frist)
                 Click(ed.Button_Next)
                 Click(ed.Button_ShowDataVocab)
