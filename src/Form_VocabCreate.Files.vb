@@ -66,10 +66,8 @@ Partial Public Class Form_VocabCreate
             If MessageBox.Show(Me, "You have not saved the Dortaza Vocab File .pio; would you like to save before exiting?", "Save Dortaza Vocab File .pio", MessageBoxButtons.YesNo) = DialogResult.Yes Then
                 saveToolStripMenuItem_Click(Me, New EventArgs)
             End If
-            Application.Exit()
-        Else
-            Application.Exit()
         End If
+        Application.Exit()
     End Sub
 
     Private Sub tsbExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -50,7 +50,7 @@ Public Module Ui
     ''' gets the path typed into its name box and is confirmed, another dialog (font, colour) is
     ''' closed with its OK button (or the button given). A later call takes over from this one.
     ''' </summary>
-    Public Function Answer(Optional ByVal path As String = Nothing, Optional ByVal button As String = Nothing) As System.Windows.Forms.Timer
+    Public Sub Answer(Optional ByVal path As String = Nothing, Optional ByVal button As String = Nothing)
         If answering IsNot Nothing Then answering.Stop()
         Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
         answering = timer
@@ -74,8 +74,7 @@ Public Module Ui
                 Next
             End Sub
         timer.Start()
-        Return timer
-    End Function
+    End Sub
 
     Private Function All(ByVal c As Control) As IEnumerable(Of Control)
         Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(All(x)))
